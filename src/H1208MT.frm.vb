@@ -137,47 +137,47 @@ Partial Public Class mFrmH1208MT
         End With
         With CntFP
             .mcntFPintF_FUNC(0) = True
-            .mcntFPintF_FUNC(F1) = True
-            .mcntFPstrL_NAME(F1) = "F1"
-            .mcntFPstrB_NAME(F1) = "終了"
-            .mcntFPcolBColor(F1) = Color.LightCoral
-            .mcntFPcolFColor(F1) = Color.Black
+            .mcntFPintF_FUNC(F終了) = True
+            .mcntFPstrL_NAME(F終了) = "F1"
+            .mcntFPstrB_NAME(F終了) = "終了"
+            .mcntFPcolBColor(F終了) = Color.LightCoral
+            .mcntFPcolFColor(F終了) = Color.Black
 
-            .mcntFPintF_FUNC(F3) = False
-            .mcntFPstrL_NAME(F3) = "F3"
-            .mcntFPstrB_NAME(F3) = "中止"
-            .mcntFPcolBColor(F3) = Color.LightPink
-            .mcntFPcolFColor(F3) = Color.Red
+            .mcntFPintF_FUNC(F中止) = False
+            .mcntFPstrL_NAME(F中止) = "F3"
+            .mcntFPstrB_NAME(F中止) = "中止"
+            .mcntFPcolBColor(F中止) = Color.LightPink
+            .mcntFPcolFColor(F中止) = Color.Red
 
-            .mcntFPintF_FUNC(F5) = True
-            .mcntFPstrL_NAME(F5) = "F5"
-            .mcntFPstrB_NAME(F5) = "フリー"
-            .mcntFPcolBColor(F5) = gcolBフリー
-            .mcntFPcolFColor(F5) = gcolFフリー
+            .mcntFPintF_FUNC(Fフリー) = True
+            .mcntFPstrL_NAME(Fフリー) = "F5"
+            .mcntFPstrB_NAME(Fフリー) = "フリー"
+            .mcntFPcolBColor(Fフリー) = gcolBフリー
+            .mcntFPcolFColor(Fフリー) = gcolFフリー
 
-            .mcntFPintF_FUNC(F6) = True
-            .mcntFPstrL_NAME(F6) = "F6"
-            .mcntFPstrB_NAME(F6) = "新規"
-            .mcntFPcolBColor(F6) = gcolB新規
-            .mcntFPcolFColor(F6) = gcolF新規
+            .mcntFPintF_FUNC(F新規) = True
+            .mcntFPstrL_NAME(F新規) = "F6"
+            .mcntFPstrB_NAME(F新規) = "新規"
+            .mcntFPcolBColor(F新規) = gcolB新規
+            .mcntFPcolFColor(F新規) = gcolF新規
 
-            .mcntFPintF_FUNC(F7) = True
-            .mcntFPstrL_NAME(F7) = "F7"
-            .mcntFPstrB_NAME(F7) = "変更"
-            .mcntFPcolBColor(F7) = gcolB変更
-            .mcntFPcolFColor(F7) = gcolF変更
+            .mcntFPintF_FUNC(F変更) = True
+            .mcntFPstrL_NAME(F変更) = "F7"
+            .mcntFPstrB_NAME(F変更) = "変更"
+            .mcntFPcolBColor(F変更) = gcolB変更
+            .mcntFPcolFColor(F変更) = gcolF変更
 
-            .mcntFPintF_FUNC(F8) = True
-            .mcntFPstrL_NAME(F8) = "F8"
-            .mcntFPstrB_NAME(F8) = "削除"
-            .mcntFPcolBColor(F8) = gcolB削除
-            .mcntFPcolFColor(F8) = gcolF削除
+            .mcntFPintF_FUNC(F削除) = True
+            .mcntFPstrL_NAME(F削除) = "F8"
+            .mcntFPstrB_NAME(F削除) = "削除"
+            .mcntFPcolBColor(F削除) = gcolB削除
+            .mcntFPcolFColor(F削除) = gcolF削除
 
-            .mcntFPintF_FUNC(F9) = True
-            .mcntFPstrL_NAME(F9) = "F9"
-            .mcntFPstrB_NAME(F9) = "出力"
-            .mcntFPcolBColor(F9) = gcolB印字
-            .mcntFPcolFColor(F9) = gcolF印字
+            .mcntFPintF_FUNC(F出力) = True
+            .mcntFPstrL_NAME(F出力) = "F9"
+            .mcntFPstrB_NAME(F出力) = "出力"
+            .mcntFPcolBColor(F出力) = gcolB印字
+            .mcntFPcolFColor(F出力) = gcolF印字
 
             .mcntFPintF_FUNC(F検索) = False
             .mcntFPstrL_NAME(F検索) = "F11"
@@ -211,7 +211,7 @@ Partial Public Class mFrmH1208MT
             '--------------------------------------------
             .mcntFPintF_FUNC(F郵便) = False
             ' The label is built from the numeric value of F8.
-            .mcntFPstrL_NAME(F郵便) = "F" & F8
+            .mcntFPstrL_NAME(F郵便) = "F" & F削除
             .mcntFPstrB_NAME(F郵便) = "郵便登録"
             .mcntFPcolBColor(F郵便) = gcolB削除
             .mcntFPcolFColor(F郵便) = gcolF削除
@@ -305,8 +305,8 @@ Partial Public Class mFrmH1208MT
         If e = False Then
             mblnChk_Cancel = False
             mblnFButton_On = False
-        ElseIf intI = F1 Or intI = F3 Or intI = F担当 Then
-            If intI = F3 Then
+        ElseIf intI = F終了 Or intI = F中止 Or intI = F担当 Then
+            If intI = F中止 Then
                 mbln中止 = True
             End If
         End If
@@ -454,14 +454,14 @@ Partial Public Class mFrmH1208MT
         End If
 
         'ファンクションキー設定
-        Fkey(F1) = True 'F1    : 終了
-        Fkey(F3) = True 'F3   : 中止
+        Fkey(F終了) = True 'F1    : 終了
+        Fkey(F中止) = True 'F3   : 中止
 
-        Fkey(F5) = True 'F5 フリー
-        Fkey(F6) = True 'F6 新規
-        Fkey(F7) = True 'F7 変更
-        Fkey(F8) = True 'F8 削除
-        Fkey(F9) = True 'F9　ＯＵＴ
+        Fkey(Fフリー) = True 'F5 フリー
+        Fkey(F新規) = True 'F6 新規
+        Fkey(F変更) = True 'F7 変更
+        Fkey(F削除) = True 'F8 削除
+        Fkey(F出力) = True 'F9　ＯＵＴ
         Fkey(F検索) = True
         ' F12 and the postal-code key stay off after a reset. Every other key is enabled.
         Fkey(F実行) = False
@@ -538,28 +538,28 @@ Partial Public Class mFrmH1208MT
 
     Private Sub CntFP_cntFkey_Down(ByVal e As Integer) Handles CntFP.cntFkey_Down
         Select Case e
-            Case F1
+            Case F終了
                 Call subResetErr()
                 Me.Close()
-            Case F3
+            Case F中止
                 mbln中止 = True
                 Call subResetErr()
                 Call sub画面初期化()
 
-            Case F5 ' フリー処理
+            Case Fフリー ' フリー処理
                 mint処理区分 = 0    '処理区分0
                 Call sub処理区分画面設定()
-            Case F6 ' 新規処理
+            Case F新規 ' 新規処理
                 mint処理区分 = 1    '処理区分1
                 Call sub処理区分画面設定()
-            Case F7 ' 変更処理
+            Case F変更 ' 変更処理
                 mint処理区分 = 2    '処理区分2
                 Call sub処理区分画面設定()
-            Case F8 ' 削除処理
+            Case F削除 ' 削除処理
                 mint処理区分 = 3    '処理区分3
                 Call sub処理区分画面設定()
 
-            Case F9
+            Case F出力
                 Call subOUT()
             Case F検索
                 Call subHome_Key_Down(2)

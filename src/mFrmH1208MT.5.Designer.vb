@@ -2,81 +2,81 @@ Partial Class mFrmH1208MT
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents CntFP As cntFkeyPanel.cntFkeyPanel
-    Private WithEvents txtCD As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtCD As NnsTextBox.NnsTextBox
     Friend WithEvents lblCD As Label
     Friend WithEvents lblNM As Label
-    Private WithEvents txtNM As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtNM As NnsTextBox.NnsTextBox
     Friend WithEvents lblSI5 As Label
     Friend WithEvents lblSI6 As Label
-    Private WithEvents txtSI6 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtSI6 As NnsTextBox.NnsTextBox
     Friend WithEvents lblMemo As Label
     Friend WithEvents CntHP As cntHaedPanel.cntHeadPanel
     Friend WithEvents lbl処理区分 As Label
     Friend WithEvents lbl2CD As Label
     Friend WithEvents lblKANA As Label
-    Private WithEvents txtSI5 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtSI5 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl2LEVELNO As Label
-    Private WithEvents txtSI7 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtSI7 As NnsTextBox.NnsTextBox
     Friend WithEvents Label3 As Label
     Friend WithEvents lblSI7 As Label
-    Private WithEvents txtSI8 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtSI8 As NnsTextBox.NnsTextBox
     Friend WithEvents lblSI8 As Label
-    Private WithEvents txtSI9 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtSI9 As NnsTextBox.NnsTextBox
     Friend WithEvents lblSI9 As Label
-    Private WithEvents txtSI10 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtSI10 As NnsTextBox.NnsTextBox
     Friend WithEvents lblSI10 As Label
-    Private WithEvents txtSI11 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtSI11 As NnsTextBox.NnsTextBox
     Friend WithEvents lblSI11 As Label
-    Private WithEvents txtSI12 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtSI12 As NnsTextBox.NnsTextBox
     Friend WithEvents lblSI33 As Label
     Friend WithEvents lblSI32 As Label
     Friend WithEvents lbl2SI15 As Label
     Friend WithEvents lblSI31 As Label
     Friend WithEvents lblSI30 As Label
-    Private WithEvents txtSI15 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtSI15 As NnsTextBox.NnsTextBox
     Friend WithEvents lblSI29 As Label
-    Private WithEvents txtSI14 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtSI14 As NnsTextBox.NnsTextBox
     Friend WithEvents lblSI26 As Label
-    Private WithEvents txtSI13 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtSI13 As NnsTextBox.NnsTextBox
     Friend WithEvents lblSI34 As Label
     Friend WithEvents lblSI14 As Label
-    Private WithEvents txtSI21 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI22 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI23 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI24 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI25 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI26 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI27 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI28 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI29 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI30_11 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI31 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI32 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI33 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI34 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI35 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI36 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI41 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI37 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI42 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI38 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI43 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI39 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI40 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI44 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI45 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI46 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI51 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI47 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI52 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI48 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI53 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI49 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI50 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI54 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtSI55 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtSI21 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI22 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI23 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI24 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI25 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI26 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI27 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI28 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI29 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI30_11 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI31 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI32 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI33 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI34 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI35 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI36 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI41 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI37 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI42 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI38 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI43 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI39 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI40 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI44 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI45 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI46 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI51 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI47 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI52 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI48 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI53 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI49 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI50 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI54 As NnsTextBox.NnsTextBox
+    Private WithEvents txtSI55 As NnsTextBox.NnsTextBox
     Friend WithEvents lblSI28 As Label
-    Private WithEvents txtKANA As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtKANA As NnsTextBox.NnsTextBox
     Friend WithEvents lblSI23 As Label
     Friend WithEvents lblSI24 As Label
     Friend WithEvents lblSI15 As Label
@@ -103,5 +103,5 @@ Partial Class mFrmH1208MT
     Friend WithEvents lbl2SI29 As Label
     Friend WithEvents lblSI37 As Label
     Friend WithEvents lblSI38 As Label
-    Private WithEvents txtSI16 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtSI16 As NnsTextBox.NnsTextBox
 End Class

@@ -511,7 +511,7 @@ is_pass:
         ' This runs after the item loop, so it overrides any limit that the delivery cycle
         ' routines set. It applies to all seven boxes, whether or not those items are enabled.
         If gintDenpCutType = 3 Then
-            For Each _ctl In TextBoxOf納品サイクル()
+            For Each _ctl In SI入力欄一覧()
                 With _ctl
                     .NnsMsg() = "入力は 0-9　です。"
                     .NnsMaxValue() = 9
@@ -522,19 +522,6 @@ is_pass:
 
         End If
     End Sub
-    ''' <summary>
-    ''' The delivery cycle boxes are yielded in the fixed order 1 to 7.
-    ''' </summary>
-    Private Iterator Function TextBoxOf納品サイクル() As IEnumerable(Of NnsTextBox.NnsTextBox)
-
-        Yield txt納品サイクル1
-        Yield txt納品サイクル2
-        Yield txt納品サイクル3
-        Yield txt納品サイクル4
-        Yield txt納品サイクル5
-        Yield txt納品サイクル6
-        Yield txt納品サイクル7
-    End Function
 #End Region
 
     Private Sub sub仕入先名(ByVal i As Integer)

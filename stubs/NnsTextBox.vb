@@ -1,0 +1,140 @@
+' Stand-in for the outside library NnsTextBox (the maker's checked input box), written from
+' what the H1208MT screen sets and reads. It does the checks for real: allowed characters,
+' half-width text, the range of the numeric and date modes and the Shift_JIS byte limit.
+' There is no IME on this machine, so NnsFurigana is raised with each typed character as its
+' own reading, in katakana, as it is typed.
+Imports System.Text
+Imports System.Windows.Forms
+
+Namespace NnsTextBox
+    Public Class NnsTextBox
+        Inherits TextBox
+
+        ''' <summary>What the box checks on leaving. Names of one mode share one value.</summary>
+        Public Enum USE_MODE
+            ﾓｰﾄﾞ制限無し = 0
+            共通 = 0
+            Strings = 0
+            整数入力 = 1
+            USE_INTEGER = 1
+            数値 = 1
+            NUMERIC = 1
+            UseBetWeen = 1
+            USE_NO = 1
+            日付 = 2
+            [DATE] = 2
+            半角のみ = 3
+            全角のみ = 4
+            文字入力 = 4
+        End Enum
+
+        Public Enum CHAR_MODE
+            ﾓｰﾄﾞ指定なし = 0
+            半角数字入力 = 1
+            NUMERIC = 1
+        End Enum
+
+        Private Shared ReadOnly Shift_JIS As Encoding = Encoding.GetEncoding("Shift_JIS")
+
+        ''' <summary>The result of the last check of any box, read by the F12 key.</summary>
+        Public Shared Property NnsErrValueSh As Boolean
+
+        Public Event NnsFurigana(ByVal strFurigana As String)
+
+        Public Property NnsMode As USE_MODE
+        Public Property NnsCharMode As CHAR_MODE
+        Public Property NnsMaxByte As Integer
+        Public Property NnsMaxValue As Decimal
+        Public Property NnsMinValue As Decimal
+        Public Property NnsFormat As String = ""
+        Public Property NnsMsg As String = ""
+        Public Property NnsOnlyChar As String = ""
+        Public Property NnsDecimal As Short
+        Public Property NnsDefault As String = ""
+        Public Property NnsSelAll As Boolean
+        Public Property NnsNextFocus As Boolean
+        Public Property NnsExitCheck As Boolean
+        Public Property NnsErrValue As Boolean
+        Public Property Nnsﾏｲﾅｽ As Boolean
+
+        Private mblnChecked As Boolean
+        Private mblnOK As Boolean = True
+
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            mblnChecked = False
+            MyBase.OnEnter(e)
+            If NnsSelAll Then SelectAll()
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If e.KeyCode = Keys.Enter AndAlso NnsNextFocus AndAlso Not e.Handled Then
+                e.SuppressKeyPress = True
+                FindForm().SelectNextControl(Me, True, True, True, True)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            MyBase.OnKeyPress(e)
+            If Not e.Handled AndAlso Not Char.IsControl(e.KeyChar) Then
+                Dim c As Char = e.KeyChar
+                ' Hiragana ぁ to ゖ sit 96 code points below their katakana.
+                If c >= "ぁ"c AndAlso c <= "ゖ"c Then c = ChrW(AscW(c) + 96)
+                RaiseEvent NnsFurigana(c)
+            End If
+        End Sub
+
+        ' Focus can leave by Leave first or by LostFocus first; the check runs once, on the first.
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            If fncCheck() Then MyBase.OnLeave(e)
+        End Sub
+
+        Protected Overrides Sub OnLostFocus(e As EventArgs)
+            fncCheck()
+            MyBase.OnLostFocus(e)
+        End Sub
+
+        Private Function fncCheck() As Boolean
+            If mblnChecked Then Return mblnOK
+            mblnChecked = True
+            mblnOK = True
+            If NnsExitCheck Then
+                mblnOK = fncValue_OK(Text)
+                NnsErrValue = Not mblnOK
+                NnsErrValueSh = NnsErrValue
+                If mblnOK Then
+                    If NnsFormat <> "" AndAlso IsNumeric(Text) Then Text = Format(CDec(Text), NnsFormat)
+                Else
+                    MsgBox(NnsMsg)
+                    BeginInvoke(New MethodInvoker(Sub() Focus()))
+                End If
+            End If
+            Return mblnOK
+        End Function
+
+        Private Function fncValue_OK(ByVal strText As String) As Boolean
+            If NnsMaxByte > 0 AndAlso Shift_JIS.GetByteCount(strText) > NnsMaxByte Then Return False
+            If Trim(strText) = "" Then Return True
+            If NnsOnlyChar <> "" Then
+                For Each c As Char In strText
+                    If NnsOnlyChar.IndexOf(c) < 0 Then Return False
+                Next
+            End If
+            Select Case NnsMode
+                Case USE_MODE.数値
+                    Dim strNo As String = Replace(strText, ",", "")
+                    If Not IsNumeric(strNo) Then Return False
+                    Return CDec(strNo) >= NnsMinValue AndAlso CDec(strNo) <= NnsMaxValue
+                Case USE_MODE.日付
+                    Dim strNo As String = Replace(strText, "/", "")
+                    If Not IsNumeric(strNo) OrElse CDec(strNo) < NnsMinValue OrElse CDec(strNo) > NnsMaxValue Then Return False
+                    Return CDec(strNo) = 0 OrElse
+                        DateTime.TryParseExact(strNo, "yyyyMMdd", Nothing, Globalization.DateTimeStyles.None, Nothing)
+                Case USE_MODE.半角のみ
+                    Return Shift_JIS.GetByteCount(strText) = strText.Length
+            End Select
+            Return True
+        End Function
+
+    End Class
+End Namespace
