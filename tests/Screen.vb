@@ -1,0 +1,149 @@
+' Test helper: resets the database from the shipped schema, makes the module's shared objects anew
+' (as a new process of the program has them), opens the program's main form on the test's thread
+' and drives it as a user would: keys, typing, focus moves, and answers to the dialogs it opens.
+Imports System.IO
+Imports System.Reflection
+Imports Npgsql
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Friend Class Screen
+    Implements IDisposable
+
+    Public Shared ReadOnly Dir As String = Path.GetDirectoryName(GetType(Screen).Assembly.Location)
+    ' Where the program looks for its INI folder: beside the process's executable, which under
+    ' the test host is not this folder.
+    Public Shared ReadOnly AppDir As String = Application.StartupPath
+    Public ReadOnly Form As mFrmH1208MT
+    ''' <summary>The text of every message box that showed, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly mAnswers As New Queue(Of Action(Of Form))
+    Private WithEvents mTimer As New Timer With {.Interval = 50}
+
+    ''' <summary>Resets the database, runs strSQL on it, then opens the main form.</summary>
+    Public Sub New(Optional ByVal strSQL As String = "")
+        Directory.CreateDirectory(Path.Combine(AppDir, "INI"))
+        File.Copy(Path.Combine(Dir, "INI", "初期設定.xml"), Path.Combine(AppDir, "INI", "初期設定.xml"), True)
+        Sql(File.ReadAllText(Path.Combine(Dir, "db", "schema.sql")) & File.ReadAllText(Path.Combine(Dir, "db", "data.sql")) & strSQL)
+        gobjCommDB = New clsCommDB.mclsCommDB
+        gobjTenpo = New clsTENPO.mclsTENPO
+        gobjTanto = New clsTANTO.mclsTANTO
+        gobjSiire = New clsSIIRE.mclsSIIRE
+        gobjZIPMF = New clsZIPMF.mclsZIPMF
+        gobjSNAME = New clsSNAME.mclsSNAME
+        gobjMAKER = New clsMAKER.mclsMAKER
+        gFrmMs_Get = New frmMASTER_GET.mfrmMASTER_GET
+        gdtbKKUBN = New DataTable
+        mTimer.Start()
+        Form = New mFrmH1208MT
+        Form.Show()
+        Pump()
+    End Sub
+
+    Public Shared Function Sql(ByVal strSQL As String) As Object
+        Using cnn As New NpgsqlConnection(Settings("Xmlオラクル"))
+            cnn.Open()
+            Using cmd As New NpgsqlCommand(strSQL, cnn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>A setting as the program's settings file beside the tests holds it now.</summary>
+    Public Shared Function Settings(ByVal strName As String) As String
+        Return XDocument.Load(Path.Combine(AppDir, "INI", "初期設定.xml")).Root.Element(strName).Value
+    End Function
+
+    Public Shared Sub SetSetting(ByVal strName As String, ByVal strValue As String)
+        Dim strFile As String = Path.Combine(AppDir, "INI", "初期設定.xml")
+        Dim doc = XDocument.Load(strFile)
+        doc.Root.Element(strName).Value = strValue
+        doc.Save(strFile)
+    End Sub
+
+    Public Sub Pump(Optional ByVal intMs As Integer = 300)
+        Dim dtmEnd As Date = Now.AddMilliseconds(intMs)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop While Now < dtmEnd
+    End Sub
+
+    Public Function Box(ByVal strName As String) As NnsTextBox.NnsTextBox
+        Return CType(Form.Controls.Find(strName, True)(0), NnsTextBox.NnsTextBox)
+    End Function
+
+    Public Function Text(ByVal strName As String) As String
+        Return Form.Controls.Find(strName, True)(0).Text
+    End Function
+
+    Public Function Active() As String
+        Return If(Form.ActiveControl Is Nothing, "", Form.ActiveControl.Name)
+    End Function
+
+    Private Shared Sub Raise(ByVal ctl As Control, ByVal strMethod As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(strMethod, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, {e})
+    End Sub
+
+    ''' <summary>Presses and releases a key on the form, as the keyboard hands it on.</summary>
+    Public Sub Key(ByVal keyData As Keys)
+        Raise(Form, "OnKeyDown", New KeyEventArgs(keyData))
+        Raise(Form, "OnKeyUp", New KeyEventArgs(keyData))
+        Pump()
+    End Sub
+
+    ''' <summary>Focuses box strName and types strText into it, replacing what it held.</summary>
+    Public Sub Type(ByVal strName As String, ByVal strText As String)
+        Dim txt = Box(strName)
+        If Not txt.Focused Then
+            txt.Focus()
+            Pump(100)
+        End If
+        txt.SelectAll()
+        txt.SelectedText = ""
+        For Each c As Char In strText
+            Dim e As New KeyPressEventArgs(c)
+            Raise(txt, "OnKeyPress", e)
+            If Not e.Handled Then txt.SelectedText = c
+        Next
+        Pump(50)
+    End Sub
+
+    ''' <summary>Types into box strName and presses Enter to move on.</summary>
+    Public Sub Enter(ByVal strName As String, ByVal strText As String)
+        Type(strName, strText)
+        Raise(Box(strName), "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Pump()
+    End Sub
+
+    ''' <summary>Answers the next dialog that opens with action, on the dialog's own loop.</summary>
+    Public Sub Answer(ByVal action As Action(Of Form))
+        mAnswers.Enqueue(action)
+    End Sub
+
+    ''' <summary>An answer that clicks the message box button of result.</summary>
+    Public Shared Function Click(ByVal result As DialogResult) As Action(Of Form)
+        Return Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.DialogResult = result).PerformClick()
+    End Function
+
+    Private Sub mTimer_Tick(sender As Object, e As EventArgs) Handles mTimer.Tick
+        Dim frmDialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
+        If frmDialog Is Nothing Then Exit Sub
+        Dim blnMsgBox As Boolean = frmDialog.GetType().Name = "MessageBoxForm"
+        If blnMsgBox AndAlso frmDialog.Tag Is Nothing Then
+            frmDialog.Tag = "seen"
+            Messages.Add(CStr(frmDialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frmDialog)))
+        End If
+        If mAnswers.Count > 0 Then
+            mAnswers.Dequeue()(frmDialog)
+        ElseIf blnMsgBox Then
+            Click(DialogResult.OK)(frmDialog)
+        End If
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not Form.IsDisposed Then Form.Close()
+        Pump(100)
+        mTimer.Dispose()
+    End Sub
+End Class
