@@ -20,11 +20,12 @@ Friend Class Screen
     Private ReadOnly mAnswers As New Queue(Of Action(Of Form))
     Private WithEvents mTimer As New Timer With {.Interval = 50}
 
-    ''' <summary>Resets the database, runs strSQL on it, then opens the main form.</summary>
-    Public Sub New(Optional ByVal strSQL As String = "")
+    ''' <summary>Resets the database and the settings, runs strSQL and subBefore, then opens the main form.</summary>
+    Public Sub New(Optional ByVal strSQL As String = "", Optional ByVal subBefore As Action = Nothing)
         Directory.CreateDirectory(Path.Combine(AppDir, "INI"))
         File.Copy(Path.Combine(Dir, "INI", "初期設定.xml"), Path.Combine(AppDir, "INI", "初期設定.xml"), True)
         Sql(File.ReadAllText(Path.Combine(Dir, "db", "schema.sql")) & File.ReadAllText(Path.Combine(Dir, "db", "data.sql")) & strSQL)
+        If subBefore IsNot Nothing Then subBefore()
         gobjCommDB = New clsCommDB.mclsCommDB
         gobjTenpo = New clsTENPO.mclsTENPO
         gobjTanto = New clsTANTO.mclsTANTO
@@ -84,6 +85,21 @@ Friend Class Screen
     Private Shared Sub Raise(ByVal ctl As Control, ByVal strMethod As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(strMethod, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, {e})
     End Sub
+
+    Public Sub KeyDown(ByVal keyData As Keys)
+        Raise(Form, "OnKeyDown", New KeyEventArgs(keyData))
+        Pump()
+    End Sub
+
+    Public Sub KeyUp(ByVal keyData As Keys)
+        Raise(Form, "OnKeyUp", New KeyEventArgs(keyData))
+        Pump()
+    End Sub
+
+    ''' <summary>The enabled keys of the F-key panel, as "F1 終了|F3 中止|...".</summary>
+    Public Function FKeys() As String
+        Return String.Join("|", Form.Controls.Find("CntFP", True)(0).Controls.OfType(Of Button).Where(Function(b) b.Enabled).Select(Function(b) b.Text.Replace(vbCrLf, " ")))
+    End Function
 
     ''' <summary>Presses and releases a key on the form, as the keyboard hands it on.</summary>
     Public Sub Key(ByVal keyData As Keys)
