@@ -225,7 +225,7 @@ Partial Public Class mFrmH1208MT
         CntFP.cntsubFP_Disp(1)
 
         'カーソル初期セット　コントロール
-        mconCONTROL = txtSI55
+        mconCONTROL = txtCD
 
         '初期処理区分 表示
         mint処理区分 = 0        'ガイダンス処理区分

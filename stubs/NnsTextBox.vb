@@ -84,14 +84,38 @@ Namespace NnsTextBox
             End If
         End Sub
 
-        ' Focus can leave by Leave first or by LostFocus first; the check runs once, on the first.
+        ' Under Mono the form's ActiveControl still names this box while Leave and LostFocus are
+        ' raised; .NET names the control that focus goes to, and the screen's handlers read it.
+        ' So both are raised, in that order, once focus has moved, after the check.
+        Private mblnLeave As Boolean
+        Private mblnLostFocus As Boolean
+
         Protected Overrides Sub OnLeave(e As EventArgs)
-            If fncCheck() Then MyBase.OnLeave(e)
+            mblnLeave = True
+            subLeft_Post()
         End Sub
 
         Protected Overrides Sub OnLostFocus(e As EventArgs)
-            fncCheck()
-            MyBase.OnLostFocus(e)
+            mblnLostFocus = True
+            subLeft_Post()
+        End Sub
+
+        Private Sub subLeft_Post()
+            If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf subLeft)) Else subLeft()
+        End Sub
+
+        Private Sub subLeft()
+            If Not (mblnLeave Or mblnLostFocus) Then Exit Sub
+            Dim blnOK As Boolean = fncCheck()
+            If mblnLeave AndAlso blnOK Then
+                mblnLeave = False
+                MyBase.OnLeave(EventArgs.Empty)
+            End If
+            mblnLeave = False
+            If mblnLostFocus Then
+                mblnLostFocus = False
+                MyBase.OnLostFocus(EventArgs.Empty)
+            End If
         End Sub
 
         Private Function fncCheck() As Boolean
