@@ -57,11 +57,9 @@ Namespace NnsTextBox
         Public Property NnsErrValue As Boolean
         Public Property Nnsﾏｲﾅｽ As Boolean
 
-        Private mblnChecked As Boolean
-        Private mblnOK As Boolean = True
-
         Protected Overrides Sub OnEnter(e As EventArgs)
-            mblnChecked = False
+            mblnPassing = (mintPending > 0)
+            mobjEntered = Me
             MyBase.OnEnter(e)
             If NnsSelAll Then SelectAll()
         End Sub
@@ -86,54 +84,63 @@ Namespace NnsTextBox
 
         ' Under Mono the form's ActiveControl still names this box while Leave and LostFocus are
         ' raised; .NET names the control that focus goes to, and the screen's handlers read it.
-        ' So both are raised, in that order, once focus has moved, after the check.
+        ' So both are raised, in that order, once focus has moved, after the check. A box that
+        ' focus only passes through while another box's Leave waits, because that box's handlers
+        ' take the focus back, is not left by the user, and neither is a box that has the focus
+        ' again by then.
+        Private Shared mblnLeft中 As Boolean
+        Private Shared mintPending As Integer
+        Private Shared mobjEntered As NnsTextBox
+        Private mblnPassing As Boolean
         Private mblnLeave As Boolean
         Private mblnLostFocus As Boolean
 
         Protected Overrides Sub OnLeave(e As EventArgs)
+            If mblnLeft中 Then Exit Sub
+            If Not (mblnLeave Or mblnLostFocus) Then mintPending += 1
             mblnLeave = True
-            subLeft_Post()
+            BeginInvoke(New MethodInvoker(AddressOf subLeft))
         End Sub
 
         Protected Overrides Sub OnLostFocus(e As EventArgs)
+            If mblnLeft中 Then Exit Sub
+            If Not (mblnLeave Or mblnLostFocus) Then mintPending += 1
             mblnLostFocus = True
-            subLeft_Post()
-        End Sub
-
-        Private Sub subLeft_Post()
-            If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf subLeft)) Else subLeft()
+            BeginInvoke(New MethodInvoker(AddressOf subLeft))
         End Sub
 
         Private Sub subLeft()
-            If Not (mblnLeave Or mblnLostFocus) Then Exit Sub
-            Dim blnOK As Boolean = fncCheck()
-            If mblnLeave AndAlso blnOK Then
-                mblnLeave = False
-                MyBase.OnLeave(EventArgs.Empty)
-            End If
+            Dim blnLeave As Boolean = mblnLeave
+            Dim blnLostFocus As Boolean = mblnLostFocus
+            If Not (blnLeave Or blnLostFocus) Then Exit Sub
             mblnLeave = False
-            If mblnLostFocus Then
-                mblnLostFocus = False
-                MyBase.OnLostFocus(EventArgs.Empty)
-            End If
+            mblnLostFocus = False
+            mintPending -= 1
+            If mblnPassing OrElse Focused OrElse FindForm().ActiveControl Is Me Then Exit Sub
+            mblnLeft中 = True
+            Try
+                If blnLeave AndAlso fncCheck() Then MyBase.OnLeave(EventArgs.Empty)
+                If blnLostFocus Then MyBase.OnLostFocus(EventArgs.Empty)
+            Finally
+                mblnLeft中 = False
+                If mobjEntered IsNot Nothing AndAlso mobjEntered.Focused Then mobjEntered.mblnPassing = False
+            End Try
         End Sub
 
+        ''' <summary>On a failure shows NnsMsg and keeps the focus here.</summary>
         Private Function fncCheck() As Boolean
-            If mblnChecked Then Return mblnOK
-            mblnChecked = True
-            mblnOK = True
-            If NnsExitCheck Then
-                mblnOK = fncValue_OK(Text)
-                NnsErrValue = Not mblnOK
-                NnsErrValueSh = NnsErrValue
-                If mblnOK Then
-                    If NnsFormat <> "" AndAlso IsNumeric(Text) Then Text = Format(CDec(Text), NnsFormat)
-                Else
-                    MsgBox(NnsMsg)
-                    BeginInvoke(New MethodInvoker(Sub() Focus()))
-                End If
+            If Not NnsExitCheck Then Return True
+            If Not fncValue_OK(Text) Then
+                NnsErrValue = True
+                NnsErrValueSh = True
+                MsgBox(NnsMsg)
+                Focus()
+                Return False
             End If
-            Return mblnOK
+            NnsErrValue = False
+            NnsErrValueSh = False
+            If NnsFormat <> "" AndAlso IsNumeric(Text) Then Text = Format(CDec(Text), NnsFormat)
+            Return True
         End Function
 
         Private Function fncValue_OK(ByVal strText As String) As Boolean

@@ -144,7 +144,7 @@ Namespace clsSIIRE
                 cmd.Parameters.AddWithValue("cd", mudtSIIRE(0).mintCD)
                 Using rdr = cmd.ExecuteReader()
                     If Not rdr.Read() Then Return False
-                    Dim objRec As Object = mudtSIIRE(0)
+                    Dim objRec As ValueType = mudtSIIRE(0)  ' not Object: VB would copy the boxed record on each call
                     For Each strDef In mstr項目
                         Dim def = fnc項目(strDef)
                         Dim objValue As Object = rdr(def.Column)

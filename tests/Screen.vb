@@ -35,6 +35,7 @@ Friend Class Screen
         gobjMAKER = New clsMAKER.mclsMAKER
         gFrmMs_Get = New frmMASTER_GET.mfrmMASTER_GET
         gdtbKKUBN = New DataTable
+        NnsTextBox.NnsTextBox.NnsErrValueSh = False
         mTimer.Start()
         Form = New mFrmH1208MT
         Form.Show()
@@ -137,9 +138,9 @@ Friend Class Screen
         mAnswers.Enqueue(action)
     End Sub
 
-    ''' <summary>An answer that clicks the message box button of result.</summary>
+    ''' <summary>An answer that closes the dialog as its button of result does.</summary>
     Public Shared Function Click(ByVal result As DialogResult) As Action(Of Form)
-        Return Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.DialogResult = result).PerformClick()
+        Return Sub(f) f.DialogResult = result
     End Function
 
     Private Sub mTimer_Tick(sender As Object, e As EventArgs) Handles mTimer.Tick
@@ -150,15 +151,25 @@ Friend Class Screen
             frmDialog.Tag = "seen"
             Messages.Add(CStr(frmDialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frmDialog)))
         End If
-        If mAnswers.Count > 0 Then
-            mAnswers.Dequeue()(frmDialog)
-        ElseIf blnMsgBox Then
-            Click(DialogResult.OK)(frmDialog)
-        End If
+        Try
+            If mAnswers.Count > 0 Then
+                mAnswers.Dequeue()(frmDialog)
+            ElseIf blnMsgBox Then
+                Click(DialogResult.OK)(frmDialog)
+            Else
+                Messages.Add("unanswered " & frmDialog.Text & ": " & String.Join(" ", frmDialog.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                frmDialog.Close()
+            End If
+        Catch ex As Exception
+            Messages.Add("answer failed: " & ex.Message)
+            frmDialog.Close()
+        End Try
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Not Form.IsDisposed Then Form.Close()
+        For Each frm In Application.OpenForms.Cast(Of Form).Reverse().ToList()
+            frm.Close()
+        Next
         Pump(100)
         mTimer.Dispose()
     End Sub
