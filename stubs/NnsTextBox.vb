@@ -84,10 +84,11 @@ Namespace NnsTextBox
 
         ' Under Mono the form's ActiveControl still names this box while Leave and LostFocus are
         ' raised; .NET names the control that focus goes to, and the screen's handlers read it.
-        ' So both are raised, in that order, once focus has moved, after the check. A box that
-        ' focus only passes through while another box's Leave waits, because that box's handlers
-        ' take the focus back, is not left by the user, and neither is a box that has the focus
-        ' again by then.
+        ' So both are raised, in that order, once focus has moved, after the check: Leave when
+        ' another control of the form is active by then, LostFocus when this box still has no
+        ' focus (it may have gone to a dialog). A box that is left loses the focus too, even when
+        ' Mono did not hand it back after a dialog. A box that focus only passes through while another
+        ' box's Leave waits, because that box's handlers take the focus back, is not left.
         Private Shared mblnLeft中 As Boolean
         Private Shared mintPending As Integer
         Private Shared mobjEntered As NnsTextBox
@@ -99,6 +100,7 @@ Namespace NnsTextBox
             If mblnLeft中 Then Exit Sub
             If Not (mblnLeave Or mblnLostFocus) Then mintPending += 1
             mblnLeave = True
+            mblnLostFocus = True
             BeginInvoke(New MethodInvoker(AddressOf subLeft))
         End Sub
 
@@ -110,13 +112,13 @@ Namespace NnsTextBox
         End Sub
 
         Private Sub subLeft()
-            Dim blnLeave As Boolean = mblnLeave
-            Dim blnLostFocus As Boolean = mblnLostFocus
-            If Not (blnLeave Or blnLostFocus) Then Exit Sub
+            If Not (mblnLeave Or mblnLostFocus) Then Exit Sub
+            Dim blnLeave As Boolean = mblnLeave AndAlso FindForm().ActiveControl IsNot Me
+            Dim blnLostFocus As Boolean = mblnLostFocus AndAlso Not Focused
             mblnLeave = False
             mblnLostFocus = False
             mintPending -= 1
-            If mblnPassing OrElse Focused OrElse FindForm().ActiveControl Is Me Then Exit Sub
+            If mblnPassing Then Exit Sub
             mblnLeft中 = True
             Try
                 If blnLeave AndAlso fncCheck() Then MyBase.OnLeave(EventArgs.Empty)

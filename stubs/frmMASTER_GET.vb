@@ -75,7 +75,7 @@ Namespace frmMASTER_GET
             MyBase.OnKeyDown(e)
             If e.KeyCode = Keys.Escape Then
                 Close()
-            ElseIf e.KeyCode = Keys.Enter AndAlso lvwList.Focused Then
+            ElseIf e.KeyCode = Keys.Enter Then
                 e.SuppressKeyPress = True
                 subChoose()
             End If

@@ -143,27 +143,47 @@ Friend Class Screen
         Return Sub(f) f.DialogResult = result
     End Function
 
+    ''' <summary>An answer that picks the row of strCode in a search dialog's list and presses Enter.</summary>
+    Public Shared Function Choose(ByVal strCode As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim lvw = CType(f.Controls.Find("lvwList", True)(0), ListView)
+                   lvw.Items.Cast(Of ListViewItem).First(Function(i) i.Text = strCode).Selected = True
+                   Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+               End Sub
+    End Function
+
+    ''' <summary>An answer that presses Esc on the dialog.</summary>
+    Public Shared ReadOnly Escape As Action(Of Form) = Sub(f) Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Escape))
+
+    ' Each dialog is answered once while it shows; the answer runs after the tick, so that a
+    ' dialog it opens in turn is answered by a later tick.
+    Private ReadOnly mAnswered As New HashSet(Of Form)
+
     Private Sub mTimer_Tick(sender As Object, e As EventArgs) Handles mTimer.Tick
+        mAnswered.RemoveWhere(Function(f) Not f.Visible)
         Dim frmDialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
-        If frmDialog Is Nothing Then Exit Sub
+        If frmDialog Is Nothing OrElse Not mAnswered.Add(frmDialog) Then Exit Sub
         Dim blnMsgBox As Boolean = frmDialog.GetType().Name = "MessageBoxForm"
-        If blnMsgBox AndAlso frmDialog.Tag Is Nothing Then
-            frmDialog.Tag = "seen"
-            Messages.Add(CStr(frmDialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frmDialog)))
+        If blnMsgBox Then Messages.Add(CStr(frmDialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frmDialog)))
+        Dim action As Action(Of Form)
+        If mAnswers.Count > 0 Then
+            action = mAnswers.Dequeue()
+        ElseIf blnMsgBox Then
+            action = Click(DialogResult.OK)
+        Else
+            action = Sub(f)
+                         Messages.Add("unanswered " & f.Text)
+                         f.Close()
+                     End Sub
         End If
-        Try
-            If mAnswers.Count > 0 Then
-                mAnswers.Dequeue()(frmDialog)
-            ElseIf blnMsgBox Then
-                Click(DialogResult.OK)(frmDialog)
-            Else
-                Messages.Add("unanswered " & frmDialog.Text & ": " & String.Join(" ", frmDialog.Controls.Cast(Of Control).Select(Function(c) c.Text)))
-                frmDialog.Close()
-            End If
-        Catch ex As Exception
-            Messages.Add("answer failed: " & ex.Message)
-            frmDialog.Close()
-        End Try
+        frmDialog.BeginInvoke(New MethodInvoker(Sub()
+                                                    Try
+                                                        action(frmDialog)
+                                                    Catch ex As Exception
+                                                        Messages.Add("answer failed: " & ex.Message)
+                                                        frmDialog.Close()
+                                                    End Try
+                                                End Sub))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
