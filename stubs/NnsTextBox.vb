@@ -72,7 +72,9 @@ Namespace NnsTextBox
             End If
         End Sub
 
+        ''' <summary>With NnsOnlyChar set, only its characters are taken as typed.</summary>
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            If NnsOnlyChar <> "" AndAlso Not Char.IsControl(e.KeyChar) AndAlso NnsOnlyChar.IndexOf(e.KeyChar) < 0 Then e.Handled = True
             MyBase.OnKeyPress(e)
             If Not e.Handled AndAlso Not Char.IsControl(e.KeyChar) Then
                 Dim c As Char = e.KeyChar
@@ -148,11 +150,6 @@ Namespace NnsTextBox
         Private Function fncValue_OK(ByVal strText As String) As Boolean
             If NnsMaxByte > 0 AndAlso Shift_JIS.GetByteCount(strText) > NnsMaxByte Then Return False
             If Trim(strText) = "" Then Return True
-            If NnsOnlyChar <> "" Then
-                For Each c As Char In strText
-                    If NnsOnlyChar.IndexOf(c) < 0 Then Return False
-                Next
-            End If
             Select Case NnsMode
                 Case USE_MODE.数値
                     Dim strNo As String = Replace(strText, ",", "")

@@ -17,7 +17,7 @@ Friend Class Screen
     Public ReadOnly Form As mFrmH1208MT
     ''' <summary>The text of every message box that showed, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
-    Private ReadOnly mAnswers As New Queue(Of Action(Of Form))
+    Private ReadOnly mAnswers As New Queue(Of (Form As String, Action As Action(Of Form)))
     Private WithEvents mTimer As New Timer With {.Interval = 50}
 
     ''' <summary>Resets the database and the settings, runs strSQL and subBefore, then opens the main form.</summary>
@@ -126,16 +126,21 @@ Friend Class Screen
         Pump(50)
     End Sub
 
-    ''' <summary>Types into box strName and presses Enter to move on.</summary>
-    Public Sub Enter(ByVal strName As String, ByVal strText As String)
-        Type(strName, strText)
+    ''' <summary>Types into box strName (where strText is given) and presses Enter to move on.</summary>
+    Public Sub Enter(ByVal strName As String, Optional ByVal strText As String = Nothing)
+        If strText IsNot Nothing Then
+            Type(strName, strText)
+        ElseIf Not Box(strName).Focused Then
+            Box(strName).Focus()
+            Pump(100)
+        End If
         Raise(Box(strName), "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Pump()
     End Sub
 
-    ''' <summary>Answers the next dialog that opens with action, on the dialog's own loop.</summary>
-    Public Sub Answer(ByVal action As Action(Of Form))
-        mAnswers.Enqueue(action)
+    ''' <summary>Answers the next dialog that opens (of class strForm, where given) with action.</summary>
+    Public Sub Answer(ByVal action As Action(Of Form), Optional ByVal strForm As String = "")
+        mAnswers.Enqueue((strForm, action))
     End Sub
 
     ''' <summary>An answer that closes the dialog as its button of result does.</summary>
@@ -152,6 +157,19 @@ Friend Class Screen
                End Sub
     End Function
 
+    ''' <summary>An answer that types strText into the box strName of the dialog and presses OK.</summary>
+    Public Shared Function TypeOK(ByVal strName As String, ByVal strText As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.Find(strName, True)(0).Text = strText
+                   f.DialogResult = DialogResult.OK
+               End Sub
+    End Function
+
+    ''' <summary>An answer that presses key on the dialog.</summary>
+    Public Shared Function Press(ByVal key As Keys) As Action(Of Form)
+        Return Sub(f) Raise(f, "OnKeyDown", New KeyEventArgs(key))
+    End Function
+
     ''' <summary>An answer that presses Esc on the dialog.</summary>
     Public Shared ReadOnly Escape As Action(Of Form) = Sub(f) Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Escape))
 
@@ -162,12 +180,16 @@ Friend Class Screen
     Private Sub mTimer_Tick(sender As Object, e As EventArgs) Handles mTimer.Tick
         mAnswered.RemoveWhere(Function(f) Not f.Visible)
         Dim frmDialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
-        If frmDialog Is Nothing OrElse Not mAnswered.Add(frmDialog) Then Exit Sub
+        If frmDialog Is Nothing OrElse mAnswered.Contains(frmDialog) Then Exit Sub
         Dim blnMsgBox As Boolean = frmDialog.GetType().Name = "MessageBoxForm"
+        Dim blnFits As Boolean = mAnswers.Count > 0 AndAlso (mAnswers.Peek().Form = "" OrElse mAnswers.Peek().Form = frmDialog.GetType().Name)
+        ' A dialog that the next answer is not for waits while it may open that one in turn.
+        If Not blnFits AndAlso Not blnMsgBox AndAlso mAnswers.Count > 0 Then Exit Sub
+        mAnswered.Add(frmDialog)
         If blnMsgBox Then Messages.Add(CStr(frmDialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frmDialog)))
         Dim action As Action(Of Form)
-        If mAnswers.Count > 0 Then
-            action = mAnswers.Dequeue()
+        If blnFits Then
+            action = mAnswers.Dequeue().Action
         ElseIf blnMsgBox Then
             action = Click(DialogResult.OK)
         Else

@@ -164,10 +164,10 @@ Public Class SupplierTests
             Assert.Equal("1=普通 2=当座 4=貯蓄 ", s.Text("lbl2SI29"))
             s.Key(Keys.F6)
             s.Enter("txtCD", "100")
-            s.Enter("txtSI29", "3")
-            Assert.Equal("txtSI29", s.Active())
-            s.Enter("txtSI29", "4")
-            Assert.NotEqual("txtSI29", s.Active())
+            s.Type("txtSI29", "3")
+            Assert.Equal("", s.Text("txtSI29"))
+            s.Type("txtSI29", "4")
+            Assert.Equal("4", s.Text("txtSI29"))
         End Using
     End Sub
 
