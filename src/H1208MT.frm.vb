@@ -648,7 +648,7 @@ Partial Public Class mFrmH1208MT
                 lbl処理区分.Text = gstrフリー処理
             Case 1
                 Me.BackColor = gcolB新規
-                lbl処理区分.ForeColor = gcolF変更
+                lbl処理区分.ForeColor = gcolF新規
                 lbl処理区分.Text = gstr新規処理
             Case 2
                 Me.BackColor = gcolB変更

@@ -115,6 +115,7 @@ Public Class SupplierTests
             Assert.Equal("F1 終了|F3 中止|F5 フリー|F6 新規|F7 変更|F8 削除|F9 出力|F11 検索", s.FKeys())
             s.Key(Keys.F6)
             Assert.Equal("[ 新規処理 ]", s.Text("lbl処理区分"))
+            Assert.Equal(Drawing.Color.Blue, s.Form.Controls.Find("lbl処理区分", True)(0).ForeColor)
             s.Key(Keys.F5)
             Assert.Equal("", s.Text("lbl処理区分"))
             s.Enter("txtCD", "200")
