@@ -1,6 +1,7 @@
 ' Stand-in for the outside library NnsTextBox (the maker's checked input box), written from
-' what the H1208MT screen sets and reads. It does the checks for real: allowed characters,
-' half-width text, the range of the numeric and date modes and the Shift_JIS byte limit.
+' what the H1208MT screen sets and reads. It does the checks for real: typed characters are
+' kept to NnsOnlyChar, and on leaving it checks half-width text, the range of the numeric and
+' date modes and the Shift_JIS byte limit.
 ' There is no IME on this machine, so NnsFurigana is raised with each typed character as its
 ' own reading, in katakana, as it is typed.
 Imports System.Text
@@ -24,6 +25,7 @@ Namespace NnsTextBox
             日付 = 2
             [DATE] = 2
             半角のみ = 3
+            ' Any text: the screen also fills these boxes with half-width kana.
             全角のみ = 4
             文字入力 = 4
         End Enum
@@ -99,22 +101,23 @@ Namespace NnsTextBox
         Private mblnLostFocus As Boolean
 
         Protected Overrides Sub OnLeave(e As EventArgs)
-            If mblnLeft中 Then Exit Sub
-            If Not (mblnLeave Or mblnLostFocus) Then mintPending += 1
-            mblnLeave = True
-            mblnLostFocus = True
-            BeginInvoke(New MethodInvoker(AddressOf subLeft))
+            subLeft_Wait(True)
         End Sub
 
         Protected Overrides Sub OnLostFocus(e As EventArgs)
+            subLeft_Wait(False)
+        End Sub
+
+        Private Sub subLeft_Wait(ByVal blnLeave As Boolean)
             If mblnLeft中 Then Exit Sub
-            If Not (mblnLeave Or mblnLostFocus) Then mintPending += 1
+            If Not mblnLostFocus Then mintPending += 1
+            mblnLeave = mblnLeave Or blnLeave
             mblnLostFocus = True
             BeginInvoke(New MethodInvoker(AddressOf subLeft))
         End Sub
 
         Private Sub subLeft()
-            If Not (mblnLeave Or mblnLostFocus) Then Exit Sub
+            If Not mblnLostFocus Then Exit Sub
             Dim blnLeave As Boolean = mblnLeave AndAlso FindForm().ActiveControl IsNot Me
             Dim blnLostFocus As Boolean = mblnLostFocus AndAlso Not Focused
             mblnLeave = False

@@ -10,7 +10,6 @@ Namespace clsSNAME
         Dim mlngSUB As Long
         Dim mdecVALUE1 As Decimal
         Dim mdecVALUE2 As Decimal
-        Dim mstrNM As String
     End Structure
 
     Public Class mclsSNAME
@@ -26,7 +25,7 @@ Namespace clsSNAME
 
         ''' <summary>Reads the row of mudtSNAME(0)'s company, main and sub; False when there is none.</summary>
         Public Function fncその他名_get() As Boolean
-            Using cmd As New NpgsqlCommand("SELECT value1, value2, coalesce(nm, '') FROM sname WHERE kaisya = @kaisya AND main = @main AND sub = @sub", mcnnMate)
+            Using cmd As New NpgsqlCommand("SELECT value1, value2 FROM sname WHERE kaisya = @kaisya AND main = @main AND sub = @sub", mcnnMate)
                 cmd.Parameters.AddWithValue("kaisya", mudtSNAME(0).mintKAISYA)
                 cmd.Parameters.AddWithValue("main", mudtSNAME(0).mintMAIN)
                 cmd.Parameters.AddWithValue("sub", mudtSNAME(0).mlngSUB)
@@ -34,7 +33,6 @@ Namespace clsSNAME
                     If Not rdr.Read() Then Return False
                     mudtSNAME(0).mdecVALUE1 = rdr.GetDecimal(0)
                     mudtSNAME(0).mdecVALUE2 = rdr.GetDecimal(1)
-                    mudtSNAME(0).mstrNM = rdr.GetString(2)
                 End Using
             End Using
             Return True
