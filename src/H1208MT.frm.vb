@@ -210,7 +210,7 @@ Partial Public Class mFrmH1208MT
             '      処理区分 郵便番号
             '--------------------------------------------
             .mcntFPintF_FUNC(F郵便) = False
-            ' The label is built from the numeric value of F8.
+            ' The label is built from the numeric value of F削除 (8).
             .mcntFPstrL_NAME(F郵便) = "F" & F削除
             .mcntFPstrB_NAME(F郵便) = "郵便登録"
             .mcntFPcolBColor(F郵便) = gcolB削除
