@@ -16,9 +16,9 @@ Partial Public Class mFrmH1208MT
     ''' </summary>
     Private Function fnc変更処理() As Boolean
         Dim wFlg As Boolean = True
-        ' Sets the staff member on the shared staff object before any save runs, so the updates
+        ' Sets the staff member on the supplier object before any save runs, so the updates
         ' are made under the logged-in staff code.
-        gobjTanto.mlngTANTO = glngIni担当者
+        gobjSiire.mlngTANTO = glngIni担当者
 
         ' Only row 0 of mudtSIIRE is filled, and it is keyed by company plus the supplier code
         ' held in mintSIIRE, not by what txtCD shows.
@@ -182,7 +182,7 @@ Partial Public Class mFrmH1208MT
     ''' </summary>
     Private Function fnc削除処理() As Boolean
         Dim wFlg As Boolean = True
-        gobjTanto.mlngTANTO = glngIni担当者
+        gobjSiire.mlngTANTO = glngIni担当者
 
         ''仕入クリア
         gobjSiire.sub_Clear_All()
@@ -236,7 +236,7 @@ Partial Public Class mFrmH1208MT
         ' The name label is cleared first so an old name never stays next to a new code.
         lblCYOUAINM.Text = ""
         If pintChouAiCd = 0 Then
-            txtCYOUAICD.Text = Format(Trim(txtCD.Text), "0")
+            txtCYOUAICD.Text = Format(CInt(Trim(txtCD.Text)), "0")
             lblCYOUAINM.Text = " 自仕入先　"
         ElseIf pintChouAiCd = CInt(Trim(txtCD.Text)) Then
             lblCYOUAINM.Text = " 自仕入先　"

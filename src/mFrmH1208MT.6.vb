@@ -318,6 +318,8 @@ Partial Public Class mFrmH1208MT
             lblLastDisp.Left = mudt項目Data(2).mintPos2 + 145
             lblLastSiireDate.Left = mudt項目Data(2).mintPos2 + 245
         End If
+        ' The 帳合先 name label is hidden once here and shown again by its item routine.
+        lblCYOUAINM.Visible = False
         ' Every item from 3 on is first disabled and hidden, and then re-enabled only if its level
         ' allows it. Both enabled arrays and all three control arrays must hold index mintMax_項目.
         For ii = 3 To mintMax_項目
@@ -343,9 +345,6 @@ Partial Public Class mFrmH1208MT
             Else
                 cntlbl2(ii).Visible = False
             End If
-            ' This label is hidden on every pass and only shown again by a later item routine.
-            lblCYOUAINM.Visible = False
-
             gudtItmNM(ii) = mudt項目Data(ii).mstrName
             mudtItemNM(ii) = mudt項目Data(ii).mstrMemo2
 

@@ -3,7 +3,7 @@
 ' kept to NnsOnlyChar, and on leaving it checks half-width text, the range of the numeric and
 ' date modes and the Shift_JIS byte limit.
 ' There is no IME on this machine, so NnsFurigana is raised with each typed character as its
-' own reading, in katakana, as it is typed.
+' own reading as it is typed: hiragana turned into katakana, every other character as typed.
 Imports System.Text
 Imports System.Windows.Forms
 

@@ -8,7 +8,6 @@ Namespace clsTANTO
         Public mobjcommDB As clsCommDB.mclsCommDB
         Public mintKAISYA As Integer
         Public mlngCD As Long
-        Public mlngTANTO As Long
         Public mstrTANTO_Name As String = ""
         Public mintPassWord As Integer
         Public mintLevel As Integer

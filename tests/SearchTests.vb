@@ -61,8 +61,13 @@ Public Class SearchTests
     <Fact>
     Public Sub A_search_closed_without_a_choice_changes_nothing()
         Using s As New Screen(仕入先)
-            s.Answer(Screen.Escape)
+            Dim strOpened As String = ""
+            s.Answer(Sub(f)
+                         strOpened = f.GetType().Name
+                         Screen.Escape(f)
+                     End Sub)
             s.Key(Keys.F11)
+            Assert.Equal("mfrmMASTER_GET", strOpened)
             Assert.Equal("", s.Text("txtCD"))
             Assert.Equal("", s.Text("lbl処理区分"))
             Assert.True(s.Box("txtCD").Enabled)

@@ -53,7 +53,7 @@ Public Class SupplierTests
             s.Enter("txtSI9", "022-222-2222")
             s.Key(Keys.F12)
             Assert.Empty(s.Messages)
-            Assert.Equal("山田商店|022-222-2222|5", Screen.Sql("SELECT nm || '|' || tel || '|' || sime1 FROM siire WHERE cd = 200"))
+            Assert.Equal("山田商店|022-222-2222|5|1", Screen.Sql("SELECT nm || '|' || tel || '|' || sime1 || '|' || tanto FROM siire WHERE cd = 200"))
             Assert.Equal("山田商店|ﾔﾏﾀﾞｼｮｳﾃﾝ", Screen.Sql("SELECT nm || '|' || kana FROM maker WHERE cd = 200"))
             Assert.Contains("を変更登録しました。", Message(s))
             ' A second change updates the maker row that the first one inserted.
@@ -130,6 +130,7 @@ Public Class SupplierTests
             s.Enter("txtCD", "100")
             s.Enter("txtCYOUAICD", "200")
             Assert.Equal("山田商店", s.Text("lblCYOUAINM"))
+            Assert.True(s.Form.Controls.Find("lblCYOUAINM", True)(0).Visible)
             s.Enter("txtCYOUAICD", "999")
             Assert.Equal("この帳合先は、登録されていません。", s.Messages.Last())
             Assert.Equal("txtCYOUAICD", s.Active())
