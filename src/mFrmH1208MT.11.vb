@@ -225,6 +225,11 @@ Partial Public Class mFrmH1208MT
     ''' this supplier's own code.
     ''' </summary>
     Private Sub txtCYOUAICD_LostFocus(sender As Object, e As EventArgs) Handles txtCYOUAICD.LostFocus
+        ' Skipped once when focus moves to the search dialog, as the code field's check is.
+        If mblnChk_Cancel = True Then
+            mblnChk_Cancel = False
+            Exit Sub
+        End If
 
         If Trim(txtCYOUAICD.Text) = "" Then
             txtCYOUAICD.Text = "0"

@@ -91,8 +91,9 @@ Namespace NnsTextBox
         ' So both are raised, in that order, once focus has moved, after the check: Leave when
         ' another control of the form is active by then, LostFocus when this box still has no
         ' focus (it may have gone to a dialog). A box that is left loses the focus too, even when
-        ' Mono did not hand it back after a dialog. A box that focus only passes through while another
-        ' box's Leave waits, because that box's handlers take the focus back, is not left.
+        ' Mono did not hand it back after a dialog. A box that focus only passes through, because
+        ' the Leave of the box it came from takes the focus back, is not entered on .NET and so is
+        ' not left; one that a LostFocus handler takes the focus from is left as any other.
         Private Shared mblnLeft中 As Boolean
         Private Shared mintPending As Integer
         Private Shared mobjEntered As NnsTextBox
@@ -123,15 +124,16 @@ Namespace NnsTextBox
             mblnLeave = False
             mblnLostFocus = False
             mintPending -= 1
-            If mblnPassing Then Exit Sub
-            mblnLeft中 = True
-            Try
-                If blnLeave AndAlso fncCheck() Then MyBase.OnLeave(EventArgs.Empty)
-                If blnLostFocus Then MyBase.OnLostFocus(EventArgs.Empty)
-            Finally
-                mblnLeft中 = False
-                If mobjEntered IsNot Nothing AndAlso mobjEntered.Focused Then mobjEntered.mblnPassing = False
-            End Try
+            If Not mblnPassing Then
+                mblnLeft中 = True
+                Try
+                    If blnLeave AndAlso fncCheck() Then MyBase.OnLeave(EventArgs.Empty)
+                Finally
+                    mblnLeft中 = False
+                End Try
+            End If
+            If mobjEntered IsNot Nothing AndAlso mobjEntered.Focused Then mobjEntered.mblnPassing = False
+            If blnLostFocus AndAlso Not mblnPassing Then MyBase.OnLostFocus(EventArgs.Empty)
         End Sub
 
         ''' <summary>On a failure shows NnsMsg and keeps the focus here.</summary>

@@ -59,6 +59,24 @@ Public Class SearchTests
     End Sub
 
     <Fact>
+    Public Sub Billing_supplier_and_postal_code_are_still_checked_after_a_search()
+        Using s As New Screen(仕入先 & "INSERT INTO zipmf VALUES (1000001, '東京都千代田区', '千代田');")
+            s.Enter("txtCD", "300")
+            s.Type("txtCYOUAICD", "")
+            s.Answer(Screen.Choose("200"))
+            s.Key(Keys.Home)
+            s.Enter("txtCYOUAICD", "777")
+            Assert.Equal("この帳合先は、登録されていません。", s.Messages.Last())
+            Assert.Equal("txtCYOUAICD", s.Active())
+            s.Enter("txtCYOUAICD", "400")
+            s.Enter("txtSI6", "1000001")
+            Assert.Equal("東京都千代田区", s.Text("txtSI7"))
+            s.Key(Keys.F12)
+            Assert.Equal("100-0001|400", Screen.Sql("SELECT zipcd || '|' || cyouai FROM siire WHERE kaisya = 1 AND cd = 300"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A_search_closed_without_a_choice_changes_nothing()
         Using s As New Screen(仕入先)
             Dim strOpened As String = ""

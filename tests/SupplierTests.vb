@@ -104,6 +104,23 @@ Public Class SupplierTests
     End Sub
 
     <Fact>
+    Public Sub Code_lookups_still_work_after_a_refused_code()
+        Using s As New Screen("INSERT INTO siire (kaisya, cd, nm, cyouai) VALUES (1, 501, '山田商店', 501), (1, 502, '鈴木商会', 502);")
+            s.Key(Keys.F6)
+            s.Enter("txtCD", "501")
+            Assert.Equal("すでに仕入先登録済みです。", s.Messages.Last())
+            s.Key(Keys.F3)
+            s.Key(Keys.F8)
+            Assert.Equal("txtCD", s.Active())
+            s.Enter("txtCD", "502")
+            Assert.Equal("鈴木商会", s.Text("txtNM"))
+            s.Key(Keys.F3)
+            s.Enter("txtCD", "501")
+            Assert.Equal("山田商店", s.Text("txtNM"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub F3_returns_to_the_starting_screen_and_F5_sets_free_mode()
         Using s As New Screen(仕入先200)
             s.Key(Keys.F7)
