@@ -18,8 +18,8 @@ Namespace H1060MT
         Private ReadOnly lblZip As New Label With {.Name = "lblZip", .Left = 100, .Top = 12, .Width = 120}
         Private ReadOnly txtName1 As New TextBox With {.Name = "txtName1", .Left = 100, .Top = 40, .Width = 360, .MaxLength = 50}
         Private ReadOnly txtName2 As New TextBox With {.Name = "txtName2", .Left = 100, .Top = 68, .Width = 360, .MaxLength = 50}
-        Private ReadOnly btnEntry As New Button With {.Name = "btnEntry", .Text = "登録", .Left = 300, .Top = 100, .Width = 80}
-        Private ReadOnly btnClose As New Button With {.Name = "btnClose", .Text = "閉じる", .Left = 385, .Top = 100, .Width = 80}
+        Private ReadOnly btnEntry As New Button With {.Name = "btnEntry", .Text = "登録", .Left = 300, .Top = 100, .Width = 80, .Height = 30}
+        Private ReadOnly btnClose As New Button With {.Name = "btnClose", .Text = "閉じる", .Left = 385, .Top = 100, .Width = 80, .Height = 30}
 
         Public Sub New()
             Text = "郵便番号 登録"

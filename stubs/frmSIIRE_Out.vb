@@ -29,7 +29,7 @@ Namespace frmSIIRE_Out
         Private ReadOnly lblCond As New Label With {.Left = 10, .Top = 12, .Width = 90}
         Private ReadOnly txtFrom As New TextBox With {.Name = "txtFrom", .Left = 100, .Top = 9, .Width = 90, .Text = "0"}
         Private ReadOnly txtTo As New TextBox With {.Name = "txtTo", .Left = 220, .Top = 9, .Width = 90, .Text = "999999"}
-        Private ReadOnly btnOut As New Button With {.Name = "btnOut", .Text = "出力", .Left = 330, .Top = 7, .Width = 80}
+        Private ReadOnly btnOut As New Button With {.Name = "btnOut", .Text = "出力", .Left = 330, .Top = 7, .Width = 80, .Height = 30}
         Private ReadOnly lvwList As New ListView With {.Name = "lvwList", .View = View.Details, .FullRowSelect = True, .MultiSelect = False, .HideSelection = False, .Left = 10, .Top = 40, .Width = 540, .Height = 400}
 
         Public Sub New()
