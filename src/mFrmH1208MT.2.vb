@@ -76,13 +76,11 @@ Partial Public Class mFrmH1208MT
         'DBオープン処理
         If gobjCommDB.pfc共通開始(Nothing) = False Then
             MsgBox("プログラム開始できませんでした。強制終了します。")
-            ' Exit Sub only leaves Load. The helper wiring, the settings copy and the option reads
-            ' are all skipped, and the form keeps loading.
-            Exit Sub
+            End
         End If
         If gobjCommDB.pfcDBOpen() = False Then
             MsgBox("データベースに接続できませんでした。強制終了します。")
-            Exit Sub
+            End
         End If
 
         ' This wiring must come after pfcDBOpen succeeds. Every helper shares the one connection
