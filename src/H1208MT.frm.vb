@@ -235,6 +235,7 @@ Partial Public Class mFrmH1208MT
 
         'Xml ファイル取得
         Call subXml_画面定義_Read() '項目長などの情報をXmlファイルから取得
+        If IsDisposed Then Exit Sub
 
         '/////////////////////////////////////////////
         'オブジェクト初期化

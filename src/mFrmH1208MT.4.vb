@@ -292,6 +292,7 @@ Partial Public Class mFrmH1208MT
                 subXml_to_項目Data()
             Catch ex As Exception
                 objFileStream.Close()
+                MsgBox("画面定義ファイルを読み込めませんでした。終了します。" & vbCrLf & vbCrLf & ex.Message, , "エラー")
                 Me.Close()
                 Exit Sub
             End Try
