@@ -163,7 +163,7 @@ Partial Class mFrmH1208MT
         Me.txtKANA.Location = New System.Drawing.Point(161, 165)
         Me.txtKANA.MaxLength = F郵便
         Me.txtKANA.Name = "txtKANA"
-        Me.txtKANA.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
+        Me.txtKANA.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.ﾓｰﾄﾞ指定なし
         Me.txtKANA.NnsDecimal = 0
         Me.txtKANA.NnsDefault = ""
         Me.txtKANA.NnsErrValue = False
