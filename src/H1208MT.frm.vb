@@ -585,6 +585,7 @@ Partial Public Class mFrmH1208MT
             Case F設定
                 Dim frmSET As New FrmH1208MT_設定
                 frmSET.ShowDialog()
+                frmSET.Dispose()
                 frmSET = Nothing
                 Call CntFP.cntsubFP_Disp(1)
 

@@ -44,6 +44,7 @@ Partial Public Class mFrmH1208MT
                     txtCD.Text = CStr(.mlngOutCD)
                     Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
                 End If
+                .Dispose()
             End With
         Else
             ' gFrmMs_Get is one shared form, so every search condition is reset here. Otherwise
