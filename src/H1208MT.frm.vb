@@ -12,15 +12,13 @@ Partial Public Class mFrmH1208MT
         cntTextBox(5) = txtSI5 : cntTextBox(6) = txtSI6
         cntTextBox(7) = txtSI7 : cntTextBox(8) = txtSI8
         cntTextBox(9) = txtSI9 : cntTextBox(10) = txtSI10
-        ' The function-key constants also serve as field slots here and in cntlbl, so changing
-        ' their values moves these text boxes to other slots.
-        cntTextBox(F検索) = txtSI11
-        cntTextBox(F実行) = txtSI12
-        cntTextBox(F担当) = txtSI13 : cntTextBox(14) = txtSI14
+        cntTextBox(11) = txtSI11
+        cntTextBox(12) = txtSI12
+        cntTextBox(13) = txtSI13 : cntTextBox(14) = txtSI14
         cntTextBox(15) = txtSI15 : cntTextBox(16) = txtSI16
-        cntTextBox(F設定) = txtSI17
+        cntTextBox(17) = txtSI17
         cntTextBox(18) = txtSI18 : cntTextBox(19) = txtSI19
-        cntTextBox(F郵便) = txtSI20
+        cntTextBox(20) = txtSI20
         cntTextBox(21) = txtSI21 : cntTextBox(22) = txtSI22
         cntTextBox(23) = txtSI23 : cntTextBox(24) = txtSI24
         cntTextBox(25) = txtSI25 : cntTextBox(26) = txtSI26
@@ -59,11 +57,11 @@ Partial Public Class mFrmH1208MT
         cntlbl(5) = lblSI5 : cntlbl(6) = lblSI6
         cntlbl(7) = lblSI7 : cntlbl(8) = lblSI8
         cntlbl(9) = lblSI9 : cntlbl(10) = lblSI10
-        cntlbl(F検索) = lblSI11
-        cntlbl(F実行) = lblSI12
-        cntlbl(F担当) = lblSI13 : cntlbl(14) = lblSI14
+        cntlbl(11) = lblSI11
+        cntlbl(12) = lblSI12
+        cntlbl(13) = lblSI13 : cntlbl(14) = lblSI14
         cntlbl(15) = lblSI15 : cntlbl(16) = Nothing
-        cntlbl(F設定) = Nothing : cntlbl(18) = Nothing : cntlbl(19) = Nothing : cntlbl(F郵便) = Nothing
+        cntlbl(17) = Nothing : cntlbl(18) = Nothing : cntlbl(19) = Nothing : cntlbl(20) = Nothing
         cntlbl(21) = lblSI21 : cntlbl(22) = lblSI22
         cntlbl(23) = lblSI23 : cntlbl(24) = lblSI24
         cntlbl(25) = Nothing : cntlbl(26) = lblSI26
@@ -210,8 +208,7 @@ Partial Public Class mFrmH1208MT
             '      処理区分 郵便番号
             '--------------------------------------------
             .mcntFPintF_FUNC(F郵便) = False
-            ' The label is built from the numeric value of F削除 (8).
-            .mcntFPstrL_NAME(F郵便) = "F" & F削除
+            .mcntFPstrL_NAME(F郵便) = "F8"
             .mcntFPstrB_NAME(F郵便) = "郵便登録"
             .mcntFPcolBColor(F郵便) = gcolB削除
             .mcntFPcolFColor(F郵便) = gcolF削除

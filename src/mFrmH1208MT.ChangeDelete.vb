@@ -143,7 +143,7 @@ Partial Public Class mFrmH1208MT
                         ' The maker name is cut to 30 bytes, not 30 characters, so double-byte
                         ' text keeps fewer characters.
                         .mudtMAKER(0).mstrNM = gFncバイトカット(Trim(txtNM.Text), 30)
-                        .mudtMAKER(0).mstrKANA = gFncバイトカット(Trim(txtKANA.Text), F郵便)
+                        .mudtMAKER(0).mstrKANA = gFncバイトカット(Trim(txtKANA.Text), 20)
                         .mudtMAKER(0).mintTNMTNO = gintIni端末
                         .mudtMAKER(0).mstrPGMID = gstrPGMID
 

@@ -84,7 +84,7 @@ Partial Class mFrmH1208MT
         Me.txtSI26.NnsSelAll = True
         Me.txtSI26.Nnsﾏｲﾅｽ = False
         Me.txtSI26.Size = New System.Drawing.Size(53, 22)
-        Me.txtSI26.TabIndex = F担当
+        Me.txtSI26.TabIndex = 13
         Me.txtSI26.Tag = "26"
         Me.txtSI26.Text = "99999"
         Me.txtSI26.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -167,7 +167,7 @@ Partial Class mFrmH1208MT
         Me.txtSI29.NnsSelAll = True
         Me.txtSI29.Nnsﾏｲﾅｽ = False
         Me.txtSI29.Size = New System.Drawing.Size(22, 22)
-        Me.txtSI29.TabIndex = F設定
+        Me.txtSI29.TabIndex = 17
         Me.txtSI29.Tag = "29"
         Me.txtSI29.Text = "9"
         Me.txtSI29.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -252,7 +252,7 @@ Partial Class mFrmH1208MT
         Me.txtSI32.NnsSelAll = True
         Me.txtSI32.Nnsﾏｲﾅｽ = False
         Me.txtSI32.Size = New System.Drawing.Size(234, 22)
-        Me.txtSI32.TabIndex = F郵便
+        Me.txtSI32.TabIndex = 20
         Me.txtSI32.Tag = "32"
         Me.txtSI32.Text = "カナ"
         Me.txtSI32.Visible = False

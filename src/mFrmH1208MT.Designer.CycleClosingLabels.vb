@@ -161,7 +161,7 @@ Partial Class mFrmH1208MT
         Me.txtKANA.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKANA.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txtKANA.Location = New System.Drawing.Point(161, 165)
-        Me.txtKANA.MaxLength = F郵便
+        Me.txtKANA.MaxLength = 20
         Me.txtKANA.Name = "txtKANA"
         Me.txtKANA.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.ﾓｰﾄﾞ指定なし
         Me.txtKANA.NnsDecimal = 0

@@ -283,7 +283,7 @@ Partial Class mFrmH1208MT
         Me.txtNM.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtNM.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txtNM.Location = New System.Drawing.Point(161, 143)
-        Me.txtNM.MaxLength = F郵便
+        Me.txtNM.MaxLength = 20
         Me.txtNM.Name = "txtNM"
         Me.txtNM.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
         Me.txtNM.NnsDecimal = CType(0, Short)
@@ -362,7 +362,7 @@ Partial Class mFrmH1208MT
         Me.txtSI5.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtSI5.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txtSI5.Location = New System.Drawing.Point(161, 187)
-        Me.txtSI5.MaxLength = F郵便
+        Me.txtSI5.MaxLength = 20
         Me.txtSI5.Name = "txtSI5"
         Me.txtSI5.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
         Me.txtSI5.NnsDecimal = CType(0, Short)
@@ -432,7 +432,7 @@ Partial Class mFrmH1208MT
         Me.Label3.Name = "Label3"
         Me.Label3.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.Label3.Size = New System.Drawing.Size(152, 22)
-        Me.Label3.TabIndex = F検索
+        Me.Label3.TabIndex = 11
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Label3.Visible = False
         '
@@ -443,7 +443,7 @@ Partial Class mFrmH1208MT
         Me.lblSI7.Location = New System.Drawing.Point(-3, 231)
         Me.lblSI7.Name = "lblSI7"
         Me.lblSI7.Size = New System.Drawing.Size(152, 22)
-        Me.lblSI7.TabIndex = F実行
+        Me.lblSI7.TabIndex = 12
         Me.lblSI7.Text = "住所1："
         Me.lblSI7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.lblSI7.Visible = False
@@ -549,7 +549,7 @@ Partial Class mFrmH1208MT
         Me.txtSI10.NnsSelAll = True
         Me.txtSI10.Nnsﾏｲﾅｽ = False
         Me.txtSI10.Size = New System.Drawing.Size(161, 22)
-        Me.txtSI10.TabIndex = F検索
+        Me.txtSI10.TabIndex = 11
         Me.txtSI10.Tag = "10"
         Me.txtSI10.Text = "ファックス"
         Me.txtSI10.Visible = False
@@ -589,7 +589,7 @@ Partial Class mFrmH1208MT
         Me.txtSI11.NnsSelAll = True
         Me.txtSI11.Nnsﾏｲﾅｽ = False
         Me.txtSI11.Size = New System.Drawing.Size(324, 22)
-        Me.txtSI11.TabIndex = F実行
+        Me.txtSI11.TabIndex = 12
         Me.txtSI11.Tag = "11"
         Me.txtSI11.Text = "ﾒｰﾙ"
         Me.txtSI11.Visible = False
@@ -688,7 +688,7 @@ Partial Class mFrmH1208MT
         Me.lblSI30.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblSI30.Location = New System.Drawing.Point(235, 411)
         Me.lblSI30.Name = "lblSI30"
-        Me.lblSI30.Size = New System.Drawing.Size(152, F郵便)
+        Me.lblSI30.Size = New System.Drawing.Size(152, 20)
         Me.lblSI30.TabIndex = 36
         Me.lblSI30.Text = "口座番号："
         Me.lblSI30.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -807,7 +807,7 @@ Partial Class mFrmH1208MT
         '
         Me.lblSI34.BackColor = System.Drawing.Color.Transparent
         Me.lblSI34.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblSI34.Location = New System.Drawing.Point(F検索, 495)
+        Me.lblSI34.Location = New System.Drawing.Point(11, 495)
         Me.lblSI34.Name = "lblSI34"
         Me.lblSI34.Size = New System.Drawing.Size(152, 22)
         Me.lblSI34.TabIndex = 51
@@ -840,7 +840,7 @@ Partial Class mFrmH1208MT
         Me.txtSI21.NnsExitCheck = True
         Me.txtSI21.NnsFormat = ""
         Me.txtSI21.NnsMaxByte = 2
-        Me.txtSI21.NnsMaxValue = New Decimal(New Integer() {F実行, 0, 0, 0})
+        Me.txtSI21.NnsMaxValue = New Decimal(New Integer() {12, 0, 0, 0})
         Me.txtSI21.NnsMinValue = New Decimal(New Integer() {1, 0, 0, -2147483648})
         Me.txtSI21.NnsMode = CType(1, NnsTextBox.NnsTextBox.USE_MODE)
         Me.txtSI21.NnsMsg = "入力は 1-12"

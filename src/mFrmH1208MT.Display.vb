@@ -217,9 +217,9 @@ Partial Public Class mFrmH1208MT
                 If strFurigana <> "" Then
                     txtSI32.Text &= strFurigana
                     strWord = txtSI32.Text
-                    ' The account-holder kana is limited to F郵便 bytes (20), half the limit used
-                    ' for the supplier kana.
-                    txtSI32.Text = sub文字修正(strWord, F郵便)
+                    ' The account-holder kana is limited to 20 bytes, half the limit used for the
+                    ' supplier kana.
+                    txtSI32.Text = sub文字修正(strWord, 20)
                 Else
                     txtSI32.Text = ""
                 End If

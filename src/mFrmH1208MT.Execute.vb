@@ -55,15 +55,15 @@ Partial Public Class mFrmH1208MT
         Else
             ' If FncGET_MSG returns False, strMSG stays empty and the dialog shows no text.
             If mint処理区分 = 1 Then
-                If gobjCommDB.FncGET_MSG(F検索, F検索) Then
+                If gobjCommDB.FncGET_MSG(11, 11) Then
                     strMSG = gobjCommDB.mstrMsg_1
                 End If
             ElseIf mint処理区分 = 2 Then
-                If gobjCommDB.FncGET_MSG(F実行, F実行) Then
+                If gobjCommDB.FncGET_MSG(12, 12) Then
                     strMSG = gobjCommDB.mstrMsg_1
                 End If
             ElseIf mint処理区分 = 3 Then
-                If gobjCommDB.FncGET_MSG(F担当, F担当) Then
+                If gobjCommDB.FncGET_MSG(13, 13) Then
                     strMSG = gobjCommDB.mstrMsg_1
                 End If
             End If
@@ -212,7 +212,7 @@ Partial Public Class mFrmH1208MT
                 .mintSIME5 = CInt(Trim(txtSI19.Text))
             End If
             '↓↓ 2014/08/28 八戸機能追加 ver13.0.0.0 BEG
-            If mbln有効(F郵便) = True Then
+            If mbln有効(20) = True Then
                 .mintSIME6 = CInt(Trim(txtSI20.Text))
             End If
             '↑↑ 2014/08/28 八戸機能追加 ver13.0.0.0 END

@@ -250,9 +250,9 @@ Partial Public Class mFrmH1208MT
             .mintIndex = CInt(strData(8))
             .mintTabStop = CInt(strData(9))
             .mintHome = CInt(strData(10))
-            .mstrNewSet = strData(F検索)
-            .mstrMemo1 = strData(F実行)
-            .mstrMemo2 = strData(F担当)
+            .mstrNewSet = strData(11)
+            .mstrMemo1 = strData(12)
+            .mstrMemo2 = strData(13)
         End With
 
     End Sub

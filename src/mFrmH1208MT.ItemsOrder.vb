@@ -33,9 +33,6 @@ Partial Public Class mFrmH1208MT
             mudtItemNM(i) = .mstrMemo2
         End With
     End Sub
-    ''' <summary>
-    ''' Same layout as the name row, but its length limit comes from F郵便 rather than a literal.
-    ''' </summary>
     Private Sub sub口座名義人氏名ｶﾅ(ByVal i As Integer)
         With Me.lblSI32
             .Visible = True
@@ -50,9 +47,8 @@ Partial Public Class mFrmH1208MT
             .TabIndex = mudt項目Data(i).mintIndex
             .Tag = mudt項目Data(i).mintTag
             .TabStop = mudt項目Data(i).mintTabStop
-            ' Both limits follow F郵便, so changing that constant also changes this field.
-            .MaxLength = F郵便 'MOD 2017/04/26
-            .NnsMaxByte = F郵便 'MOD 2017/04/26
+            .MaxLength = 20 'MOD 2017/04/26
+            .NnsMaxByte = 20 'MOD 2017/04/26
             .ImeMode = ImeMode.KatakanaHalf
             gudtItmNM(i) = mudt項目Data(i).mstrName
             mudtItemNM(i) = mudt項目Data(i).mstrMemo2

@@ -325,17 +325,17 @@ Partial Public Class mFrmH1208MT
             txtSI39.Text = Format(CInt(mudt項目Data(39).mstrNewSet), "0")          '***ADD START***
             txtSI40.Text = Format(CInt(mudt項目Data(40).mstrNewSet), "0")          '***ADD START***
             txtSI41.Text = Format(CInt(mudt項目Data(41).mstrNewSet), "0")          '***ADD START***
-            txtSI13.Text = Format(CInt(mudt項目Data(F担当).mstrNewSet), "0")          '***ADD START***
+            txtSI13.Text = Format(CInt(mudt項目Data(13).mstrNewSet), "0")          '***ADD START***
 
             txtSI37.Text = Format(CInt(mudt項目Data(37).mstrNewSet), "0")          '***ADD START***
             txtSI38.Text = Format(CInt(mudt項目Data(38).mstrNewSet), "0")          '***ADD START***
             txtSI56.Text = Format(CInt(mudt項目Data(56).mstrNewSet), "0")          '***ADD START***
             txtSI15.Text = Format(CInt(mudt項目Data(15).mstrNewSet), "0")          '***ADD START***
             txtSI16.Text = Format(CInt(mudt項目Data(16).mstrNewSet), "0")          '***ADD START***
-            txtSI17.Text = Format(CInt(mudt項目Data(F設定).mstrNewSet), "0")          'FC 2005.05.18 MODIFY
+            txtSI17.Text = Format(CInt(mudt項目Data(17).mstrNewSet), "0")          'FC 2005.05.18 MODIFY
             txtSI18.Text = Format(CInt(mudt項目Data(18).mstrNewSet), "0")          '***ADD START***
             txtSI19.Text = Format(CInt(mudt項目Data(19).mstrNewSet), "0")          '***ADD START***
-            txtSI20.Text = Format(CInt(mudt項目Data(F郵便).mstrNewSet), "0")          'FC 2005.05.18 MODIFY
+            txtSI20.Text = Format(CInt(mudt項目Data(20).mstrNewSet), "0")          'FC 2005.05.18 MODIFY
             txtSI42.Text = Format(CInt(mudt項目Data(42).mstrNewSet), "0")          '***ADD START***
             txtSI43.Text = Format(CInt(mudt項目Data(43).mstrNewSet), "0")          '***ADD START***
             txtSI44.Text = Format(CInt(mudt項目Data(44).mstrNewSet), "0")          '***ADD START***
