@@ -225,7 +225,7 @@ Partial Public Class mFrmH1208MT
         mconCONTROL = txtCD
 
         '初期処理区分 表示
-        mint処理区分 = 0        'ガイダンス処理区分
+        mint処理区分 = フリー        'ガイダンス処理区分
         ' sub処理区分画面設定 focuses mconCONTROL, so it must be set before this call. txtCD takes focus
         ' only at the end of this handler.
         Call sub処理区分画面設定() 'ガイダンス処理区分表示
@@ -494,8 +494,7 @@ Partial Public Class mFrmH1208MT
             CntFP.cntsubFP_Disp(2)
             'シフトを外した状態
         ElseIf e.KeyCode >= Keys.F1 And e.KeyCode <= Keys.F24 Then
-            ' Keys.F1 is 112, so subtracting 111 turns F1 to F24 into the panel numbers 1 to 24.
-            CntFP.cntFkey_Down_Chk(e.KeyCode - 111)
+            CntFP.cntFkey_Down_Chk(e.KeyCode - Keys.F1 + 1)
         ElseIf e.KeyCode = Keys.Home Then
             Dim intI As Integer
             intI = Me.ActiveControl.Tag
@@ -545,16 +544,16 @@ Partial Public Class mFrmH1208MT
                 Call sub画面初期化()
 
             Case Fフリー ' フリー処理
-                mint処理区分 = 0    '処理区分0
+                mint処理区分 = フリー    '処理区分0
                 Call sub処理区分画面設定()
             Case F新規 ' 新規処理
-                mint処理区分 = 1    '処理区分1
+                mint処理区分 = 新規    '処理区分1
                 Call sub処理区分画面設定()
             Case F変更 ' 変更処理
-                mint処理区分 = 2    '処理区分2
+                mint処理区分 = 変更    '処理区分2
                 Call sub処理区分画面設定()
             Case F削除 ' 削除処理
-                mint処理区分 = 3    '処理区分3
+                mint処理区分 = 削除    '処理区分3
                 Call sub処理区分画面設定()
 
             Case F出力
@@ -641,23 +640,23 @@ Partial Public Class mFrmH1208MT
     ''' </summary>
     Private Sub sub処理区分画面設定()
         Select Case mint処理区分
-            Case 0
+            Case フリー
                 Me.BackColor = gcolBフリー
                 lbl処理区分.ForeColor = gcolFフリー
                 lbl処理区分.Text = gstrフリー処理
-            Case 1
+            Case 新規
                 Me.BackColor = gcolB新規
                 lbl処理区分.ForeColor = gcolF新規
                 lbl処理区分.Text = gstr新規処理
-            Case 2
+            Case 変更
                 Me.BackColor = gcolB変更
                 lbl処理区分.ForeColor = gcolF変更
                 lbl処理区分.Text = gstr変更処理
-            Case 3
+            Case 削除
                 Me.BackColor = gcolB削除
                 lbl処理区分.ForeColor = gcolF削除
                 lbl処理区分.Text = gstr削除処理
-            Case 4
+            Case 出力
                 Me.BackColor = gcolB印字
                 lbl処理区分.ForeColor = gcolF印字
                 lbl処理区分.Text = gstr印字処理

@@ -54,15 +54,15 @@ Partial Public Class mFrmH1208MT
 
         Else
             ' If FncGET_MSG returns False, strMSG stays empty and the dialog shows no text.
-            If mint処理区分 = 1 Then
+            If mint処理区分 = 新規 Then
                 If gobjCommDB.FncGET_MSG(11, 11) Then
                     strMSG = gobjCommDB.mstrMsg_1
                 End If
-            ElseIf mint処理区分 = 2 Then
+            ElseIf mint処理区分 = 変更 Then
                 If gobjCommDB.FncGET_MSG(12, 12) Then
                     strMSG = gobjCommDB.mstrMsg_1
                 End If
-            ElseIf mint処理区分 = 3 Then
+            ElseIf mint処理区分 = 削除 Then
                 If gobjCommDB.FncGET_MSG(13, 13) Then
                     strMSG = gobjCommDB.mstrMsg_1
                 End If
@@ -90,7 +90,7 @@ Partial Public Class mFrmH1208MT
 
         ' A new supplier requires the key to be absent; change and delete require it to be
         ' present.
-        If mint処理区分 = 1 Then
+        If mint処理区分 = 新規 Then
 
             If blnSM Then
                 If gobjCommDB.FncGET_MSG(85, 41) Then
@@ -108,7 +108,7 @@ Partial Public Class mFrmH1208MT
                 End If
                 blnRet = False
             Else
-                If mint処理区分 = 2 Then
+                If mint処理区分 = 変更 Then
                     blnRet = fnc変更処理()
                 Else
                     blnRet = fnc削除処理()
@@ -121,11 +121,11 @@ Partial Public Class mFrmH1208MT
         ' a failed write.
         If blnRet Then
 
-            If mint処理区分 = 1 Then
+            If mint処理区分 = 新規 Then
                 Me.CntFP.mcntFPstrMsg = "仕入先番号 : " & mintSIIRE & " を新規登録しました。"
-            ElseIf mint処理区分 = 2 Then
+            ElseIf mint処理区分 = 変更 Then
                 Me.CntFP.mcntFPstrMsg = "仕入先番号 : " & mintSIIRE & " を変更登録しました。"
-            ElseIf mint処理区分 = 3 Then
+            ElseIf mint処理区分 = 削除 Then
                 Me.CntFP.mcntFPstrMsg = "仕入先番号 : " & mintSIIRE & " を削除しました。"
             End If
 

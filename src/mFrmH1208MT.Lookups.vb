@@ -238,7 +238,7 @@ Partial Public Class mFrmH1208MT
 
         ' Mode 0 means not decided yet. An existing code turns it into a change (2). In new mode
         ' (1) the code is rejected as already registered.
-        If mint処理区分 = 0 Or mint処理区分 = 2 Or mint処理区分 = 3 Then
+        If mint処理区分 = フリー Or mint処理区分 = 変更 Or mint処理区分 = 削除 Then
 
             sub仕入先内容表示()
 
@@ -260,21 +260,21 @@ Partial Public Class mFrmH1208MT
 
             lbl2CD.Text = ""
 
-            If mint処理区分 = 0 Then
-                mint処理区分 = 2
+            If mint処理区分 = フリー Then
+                mint処理区分 = 変更
             End If
 
             Call sub処理区分画面設定()
             ' Change and delete allow keys 3, 7, 8 and execute. Search, staff and setting are
             ' locked while a record is open.
-            Fkey(3) = True
-            Fkey(7) = True
-            Fkey(8) = True
+            Fkey(F中止) = True
+            Fkey(F変更) = True
+            Fkey(F削除) = True
             Fkey(F実行) = True
-            Fkey(1) = False
-            Fkey(5) = False
-            Fkey(6) = False
-            Fkey(9) = False
+            Fkey(F終了) = False
+            Fkey(Fフリー) = False
+            Fkey(F新規) = False
+            Fkey(F出力) = False
             Fkey(F検索) = False
             Fkey(F担当) = False       '***ADD START***
             Fkey(F設定) = False
@@ -305,10 +305,10 @@ Partial Public Class mFrmH1208MT
 
         ' A missing code switches an undecided screen to new-entry mode. In change or delete mode
         ' it is rejected.
-        If mint処理区分 = 0 Or mint処理区分 = 1 Then
+        If mint処理区分 = フリー Or mint処理区分 = 新規 Then
 
             lbl2CD.Text = ""
-            mint処理区分 = 1
+            mint処理区分 = 新規
 
             ' Every default except the two memo defaults must be numeric. CInt throws on a blank
             ' or non-numeric default, and Format "0" drops leading zeros.
@@ -374,15 +374,15 @@ Partial Public Class mFrmH1208MT
             txtHTAX.Text = Format(CInt(mudt項目Data(90).mstrNewSet), "0")          '***ADD START***
 
             Call sub処理区分画面設定()
-            Fkey(3) = True
+            Fkey(F中止) = True
             Fkey(F実行) = True
-            Fkey(1) = False
-            Fkey(5) = False
-            Fkey(6) = False
+            Fkey(F終了) = False
+            Fkey(Fフリー) = False
+            Fkey(F新規) = False
             ' Unlike change mode, keys 7 and 8 stay off for a new record.
-            Fkey(7) = False
-            Fkey(8) = False
-            Fkey(9) = False
+            Fkey(F変更) = False
+            Fkey(F削除) = False
+            Fkey(F出力) = False
             Fkey(F検索) = False
             Fkey(F担当) = False       '***ADD START***
             Fkey(F設定) = False
