@@ -286,7 +286,7 @@ Partial Public Class mFrmH1208MT
         NnsTxt = CType(sender, NnsTextBox.NnsTextBox)
         ' Tag must hold the integer index of this box's entry in mudt項目Data. That entry supplies
         ' the guidance text.
-        intI = CType(sender, NnsTextBox.NnsTextBox).Tag
+        intI = NnsTxt.Tag
         lblMemo.Text = mudt項目Data(intI).mstrMemo1
 
     End Sub
@@ -321,7 +321,7 @@ Partial Public Class mFrmH1208MT
         mconCONTROL = Me.ActiveControl
 
         NnsTxt = CType(sender, NnsTextBox.NnsTextBox)
-        intNo = CType(sender, NnsTextBox.NnsTextBox).Tag
+        intNo = NnsTxt.Tag
         ' The item data's mintTag is the field number used by the checks below and as the
         ' cntTextBox slot. It must match the slot the box was stored in.
         intTAG = mudt項目Data(intNo).mintTag
@@ -331,7 +331,7 @@ Partial Public Class mFrmH1208MT
 
         mintLastControl = intTAG
         '次のコントロールセット
-        intI = CType(sender, NnsTextBox.NnsTextBox).TabIndex
+        intI = NnsTxt.TabIndex
 
         ' On the box whose TabIndex is gintLastNns, its own next-focus is switched off while focus
         ' goes to the F12 button, then switched back on.

@@ -196,7 +196,6 @@ Partial Public Class mFrmH1208MT
     ''' <param name="strFurigana"></param>
     ''' <remarks></remarks>
     Private Sub Txt漢字_NnsFurigana(ByVal strFurigana As String) Handles txtNM.NnsFurigana, txtSI31.NnsFurigana
-        Dim strWord As String
         ' The target field is chosen by the Tag of the focused control, not by which control
         ' raised the event. Tag 3 writes the supplier kana and Tag 31 writes the account-holder
         ' kana. Any other Tag changes nothing.
@@ -207,8 +206,7 @@ Partial Public Class mFrmH1208MT
                     ' conversions build up. The truncation below then cuts the combined text to 40
                     ' bytes.
                     txtKANA.Text &= strFurigana
-                    strWord = txtKANA.Text
-                    txtKANA.Text = sub文字修正(strWord, 40)
+                    txtKANA.Text = sub文字修正(txtKANA.Text, 40)
                 Else
                     ' An empty reading clears the kana field instead of appending nothing.
                     txtKANA.Text = ""
@@ -216,10 +214,9 @@ Partial Public Class mFrmH1208MT
             Case 31
                 If strFurigana <> "" Then
                     txtSI32.Text &= strFurigana
-                    strWord = txtSI32.Text
                     ' The account-holder kana is limited to 20 bytes, half the limit used for the
                     ' supplier kana.
-                    txtSI32.Text = sub文字修正(strWord, 20)
+                    txtSI32.Text = sub文字修正(txtSI32.Text, 20)
                 Else
                     txtSI32.Text = ""
                 End If

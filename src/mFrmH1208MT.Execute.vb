@@ -249,7 +249,7 @@ Partial Public Class mFrmH1208MT
                 If txtSI30.Text = "" Then
                     .mlngFKOZA = 0
                 Else
-                    .mlngFKOZA = CLng(txtSI30.Text.Trim.ToString)
+                    .mlngFKOZA = CLng(txtSI30.Text.Trim)
                 End If
             End If
             If mbln有効(31) = True Then
@@ -413,7 +413,7 @@ Partial Public Class mFrmH1208MT
                     With .mudtMAKER(0)
                         .mintKAISYA = gintIni会社
                         ' The maker code is the supplier number, so both masters share the key.
-                        .mintCD = CInt(mintSIIRE)
+                        .mintCD = mintSIIRE
 
                     End With
 

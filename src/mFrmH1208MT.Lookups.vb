@@ -4,8 +4,6 @@ Partial Public Class mFrmH1208MT
     '***ADD START 0220
     Private Sub subHome_Key_Down(ByVal intTag As Integer)
         Dim intMaster As Integer
-        Dim HOMENO As Integer
-        Dim TANTOLvL As Integer
 
         ' The item's home value picks which master the search shows: 8 suppliers, 14 staff, 24
         ' postal codes.
@@ -22,7 +20,7 @@ Partial Public Class mFrmH1208MT
                 .mblnInCond1_Flag = True
                 .mstrInCond1_Name = "仕入先:"
 
-                .mintInMode = CLng(0)
+                .mintInMode = 0
                 '  END 2016/08/12
 
                 .mintInMaster = intMaster
@@ -441,9 +439,7 @@ Partial Public Class mFrmH1208MT
         blnEorr = True
 
         Dim ZIPCD As String
-        Dim ZIPCD2 As String
         ZIPCD = txtSI6.Text.Replace("-", "")
-        ZIPCD2 = txtSI6.Text
 
         txtSI6.Text = ZIPCD
 
@@ -452,7 +448,7 @@ Partial Public Class mFrmH1208MT
         txtSI6.Text = Mid(ZIPCD, 1, 3) & "-" & Mid(ZIPCD, 4, 7)
 
         If txtSI6.Text = "" Then
-            txtSI6.Text = CStr(0)
+            txtSI6.Text = "0"
         End If
 
         ReDim gobjZIPMF.mudtZIPMF(0)
