@@ -10,7 +10,6 @@ Imports clsSIIRE
 Imports clsZIPMF
 Imports H1060MT
 Imports frmMASTER_GET
-Imports cls共通処理
 Imports clsSNAME
 Imports clsMAKER
 

@@ -1,7 +1,5 @@
 Imports NnsTextBox
 Imports NnsTextBox.NnsTextBox
-Imports Oracle.DataAccess.Client
-Imports Oracle.DataAccess.Types
 Partial Class mFrmH1208MT
     Inherits System.Windows.Forms.Form
 

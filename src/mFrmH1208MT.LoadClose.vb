@@ -3,7 +3,6 @@ Option Explicit On
 
 Imports VB = Microsoft.VisualBasic
 Imports Microsoft.VisualBasic.ControlChars
-Imports Oracle.DataAccess.Client
 
 Partial Public Class mFrmH1208MT
     Inherits System.Windows.Forms.Form

@@ -3,13 +3,11 @@ Imports cntFkeyPanel
 Imports cntFkeyPanel86
 Imports cntHaedPanel
 Imports cntHaedPanel86
-Imports Oracle.DataAccess.Types
 Imports clsCommDB
 Imports clsTENPO
 Imports clsTANTO
 Imports clsSIIRE
 Imports clsZIPMF
-Imports cls共通処理
 Imports frmMASTER_GET
 Imports H1060MT
 Imports clsSNAME
