@@ -11,7 +11,7 @@ Partial Class mFrmH1208MT
         '
         Me.txtSI61.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtSI61.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtSI61.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMERIC
+        Me.txtSI61.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txtSI61.NnsMsg = ""
         Me.txtSI61.NnsNextFocus = True
         Me.txtSI61.NnsOnlyChar = ""
@@ -30,7 +30,7 @@ Partial Class mFrmH1208MT
         Me.txtSI60.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txtSI60.Location = New System.Drawing.Point(593, 514)
         Me.txtSI60.Name = "txtSI60"
-        Me.txtSI60.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC
+        Me.txtSI60.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
         Me.txtSI60.NnsDecimal = 0
         Me.txtSI60.NnsDefault = ""
         Me.txtSI60.NnsErrValue = False
@@ -39,7 +39,7 @@ Partial Class mFrmH1208MT
         Me.txtSI60.NnsMaxByte = 3
         Me.txtSI60.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtSI60.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtSI60.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMERIC
+        Me.txtSI60.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txtSI60.NnsMsg = ""
         Me.txtSI60.NnsNextFocus = True
         Me.txtSI60.NnsOnlyChar = ""
@@ -58,7 +58,7 @@ Partial Class mFrmH1208MT
         Me.txtSI59.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txtSI59.Location = New System.Drawing.Point(551, 514)
         Me.txtSI59.Name = "txtSI59"
-        Me.txtSI59.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC
+        Me.txtSI59.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
         Me.txtSI59.NnsDecimal = 0
         Me.txtSI59.NnsDefault = ""
         Me.txtSI59.NnsErrValue = False
@@ -67,7 +67,7 @@ Partial Class mFrmH1208MT
         Me.txtSI59.NnsMaxByte = 3
         Me.txtSI59.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtSI59.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtSI59.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMERIC
+        Me.txtSI59.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txtSI59.NnsMsg = ""
         Me.txtSI59.NnsNextFocus = True
         Me.txtSI59.NnsOnlyChar = ""
@@ -86,7 +86,7 @@ Partial Class mFrmH1208MT
         Me.txtSI58.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txtSI58.Location = New System.Drawing.Point(507, 514)
         Me.txtSI58.Name = "txtSI58"
-        Me.txtSI58.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC
+        Me.txtSI58.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
         Me.txtSI58.NnsDecimal = 0
         Me.txtSI58.NnsDefault = ""
         Me.txtSI58.NnsErrValue = False
@@ -95,7 +95,7 @@ Partial Class mFrmH1208MT
         Me.txtSI58.NnsMaxByte = 3
         Me.txtSI58.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtSI58.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtSI58.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMERIC
+        Me.txtSI58.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txtSI58.NnsMsg = ""
         Me.txtSI58.NnsNextFocus = True
         Me.txtSI58.NnsOnlyChar = ""
@@ -138,7 +138,7 @@ Partial Class mFrmH1208MT
         Me.txtSI64.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txtSI64.Location = New System.Drawing.Point(916, 441)
         Me.txtSI64.Name = "txtSI64"
-        Me.txtSI64.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC
+        Me.txtSI64.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
         Me.txtSI64.NnsDecimal = 0
         Me.txtSI64.NnsDefault = ""
         Me.txtSI64.NnsErrValue = False
@@ -147,7 +147,7 @@ Partial Class mFrmH1208MT
         Me.txtSI64.NnsMaxByte = 10
         Me.txtSI64.NnsMaxValue = New Decimal(New Integer() {99999999, 0, 0, 0})
         Me.txtSI64.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtSI64.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DATE
+        Me.txtSI64.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.日付
         Me.txtSI64.NnsMsg = "入力は 日付　です。"
         Me.txtSI64.NnsNextFocus = True
         Me.txtSI64.NnsOnlyChar = ""
@@ -178,7 +178,7 @@ Partial Class mFrmH1208MT
         Me.txtSI65.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txtSI65.Location = New System.Drawing.Point(916, 469)
         Me.txtSI65.Name = "txtSI65"
-        Me.txtSI65.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC
+        Me.txtSI65.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
         Me.txtSI65.NnsDecimal = 0
         Me.txtSI65.NnsDefault = ""
         Me.txtSI65.NnsErrValue = False
@@ -187,7 +187,7 @@ Partial Class mFrmH1208MT
         Me.txtSI65.NnsMaxByte = 10
         Me.txtSI65.NnsMaxValue = New Decimal(New Integer() {99999999, 0, 0, 0})
         Me.txtSI65.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtSI65.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.DATE
+        Me.txtSI65.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.日付
         Me.txtSI65.NnsMsg = "入力は 日付　です。"
         Me.txtSI65.NnsNextFocus = True
         Me.txtSI65.NnsOnlyChar = ""
@@ -218,7 +218,7 @@ Partial Class mFrmH1208MT
         Me.txtSI66.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txtSI66.Location = New System.Drawing.Point(162, 524)
         Me.txtSI66.Name = "txtSI66"
-        Me.txtSI66.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC
+        Me.txtSI66.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
         Me.txtSI66.NnsDecimal = 0
         Me.txtSI66.NnsDefault = ""
         Me.txtSI66.NnsErrValue = False
@@ -227,7 +227,7 @@ Partial Class mFrmH1208MT
         Me.txtSI66.NnsMaxByte = 1
         Me.txtSI66.NnsMaxValue = New Decimal(New Integer() {2, 0, 0, 0})
         Me.txtSI66.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtSI66.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMERIC
+        Me.txtSI66.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txtSI66.NnsMsg = ""
         Me.txtSI66.NnsNextFocus = True
         Me.txtSI66.NnsOnlyChar = ""
@@ -270,7 +270,7 @@ Partial Class mFrmH1208MT
         Me.txtSI67.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txtSI67.Location = New System.Drawing.Point(349, 513)
         Me.txtSI67.Name = "txtSI67"
-        Me.txtSI67.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC
+        Me.txtSI67.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
         Me.txtSI67.NnsDecimal = 0
         Me.txtSI67.NnsDefault = ""
         Me.txtSI67.NnsErrValue = False
@@ -279,7 +279,7 @@ Partial Class mFrmH1208MT
         Me.txtSI67.NnsMaxByte = 1
         Me.txtSI67.NnsMaxValue = New Decimal(New Integer() {4, 0, 0, 0})
         Me.txtSI67.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtSI67.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMERIC
+        Me.txtSI67.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txtSI67.NnsMsg = ""
         Me.txtSI67.NnsNextFocus = True
         Me.txtSI67.NnsOnlyChar = ""
@@ -323,7 +323,7 @@ Partial Class mFrmH1208MT
         Me.txtSI83.Location = New System.Drawing.Point(595, 533)
         Me.txtSI83.MaxLength = 3
         Me.txtSI83.Name = "txtSI83"
-        Me.txtSI83.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC
+        Me.txtSI83.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
         Me.txtSI83.NnsDecimal = 0
         Me.txtSI83.NnsDefault = ""
         Me.txtSI83.NnsErrValue = False
@@ -332,7 +332,7 @@ Partial Class mFrmH1208MT
         Me.txtSI83.NnsMaxByte = 3
         Me.txtSI83.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtSI83.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtSI83.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMERIC
+        Me.txtSI83.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txtSI83.NnsMsg = ""
         Me.txtSI83.NnsNextFocus = True
         Me.txtSI83.NnsOnlyChar = ""
@@ -363,7 +363,7 @@ Partial Class mFrmH1208MT
         Me.txtSI84.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txtSI84.Location = New System.Drawing.Point(608, 145)
         Me.txtSI84.Name = "txtSI84"
-        Me.txtSI84.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC
+        Me.txtSI84.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
         Me.txtSI84.NnsDecimal = 0
         Me.txtSI84.NnsDefault = ""
         Me.txtSI84.NnsErrValue = False
@@ -372,7 +372,7 @@ Partial Class mFrmH1208MT
         Me.txtSI84.NnsMaxByte = 1
         Me.txtSI84.NnsMaxValue = New Decimal(New Integer() {2, 0, 0, 0})
         Me.txtSI84.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtSI84.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMERIC
+        Me.txtSI84.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txtSI84.NnsMsg = ""
         Me.txtSI84.NnsNextFocus = True
         Me.txtSI84.NnsOnlyChar = ""
@@ -415,7 +415,7 @@ Partial Class mFrmH1208MT
         Me.txtSI85.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txtSI85.Location = New System.Drawing.Point(608, 168)
         Me.txtSI85.Name = "txtSI85"
-        Me.txtSI85.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC
+        Me.txtSI85.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
         Me.txtSI85.NnsDecimal = 0
         Me.txtSI85.NnsDefault = ""
         Me.txtSI85.NnsErrValue = False
@@ -424,7 +424,7 @@ Partial Class mFrmH1208MT
         Me.txtSI85.NnsMaxByte = 1
         Me.txtSI85.NnsMaxValue = New Decimal(New Integer() {2, 0, 0, 0})
         Me.txtSI85.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtSI85.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMERIC
+        Me.txtSI85.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txtSI85.NnsMsg = ""
         Me.txtSI85.NnsNextFocus = True
         Me.txtSI85.NnsOnlyChar = ""
@@ -492,7 +492,7 @@ Partial Class mFrmH1208MT
         Me.txtMemo1.Location = New System.Drawing.Point(160, 558)
         Me.txtMemo1.MaxLength = 100
         Me.txtMemo1.Name = "txtMemo1"
-        Me.txtMemo1.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC
+        Me.txtMemo1.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
         Me.txtMemo1.NnsDecimal = 0
         Me.txtMemo1.NnsDefault = ""
         Me.txtMemo1.NnsErrValue = False
@@ -501,7 +501,7 @@ Partial Class mFrmH1208MT
         Me.txtMemo1.NnsMaxByte = 100
         Me.txtMemo1.NnsMaxValue = New Decimal(New Integer() {4, 0, 0, 0})
         Me.txtMemo1.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtMemo1.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Strings
+        Me.txtMemo1.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.文字入力
         Me.txtMemo1.NnsMsg = ""
         Me.txtMemo1.NnsNextFocus = True
         Me.txtMemo1.NnsOnlyChar = ""
@@ -533,7 +533,7 @@ Partial Class mFrmH1208MT
         Me.txtMemo2.Location = New System.Drawing.Point(161, 569)
         Me.txtMemo2.MaxLength = 100
         Me.txtMemo2.Name = "txtMemo2"
-        Me.txtMemo2.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC
+        Me.txtMemo2.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
         Me.txtMemo2.NnsDecimal = 0
         Me.txtMemo2.NnsDefault = ""
         Me.txtMemo2.NnsErrValue = False
@@ -542,7 +542,7 @@ Partial Class mFrmH1208MT
         Me.txtMemo2.NnsMaxByte = 100
         Me.txtMemo2.NnsMaxValue = New Decimal(New Integer() {4, 0, 0, 0})
         Me.txtMemo2.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtMemo2.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Strings
+        Me.txtMemo2.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.文字入力
         Me.txtMemo2.NnsMsg = ""
         Me.txtMemo2.NnsNextFocus = True
         Me.txtMemo2.NnsOnlyChar = ""
@@ -586,7 +586,7 @@ Partial Class mFrmH1208MT
         Me.txtSI89.Location = New System.Drawing.Point(856, 595)
         Me.txtSI89.MaxLength = 3
         Me.txtSI89.Name = "txtSI89"
-        Me.txtSI89.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC
+        Me.txtSI89.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
         Me.txtSI89.NnsDecimal = 0
         Me.txtSI89.NnsDefault = ""
         Me.txtSI89.NnsErrValue = False
@@ -595,7 +595,7 @@ Partial Class mFrmH1208MT
         Me.txtSI89.NnsMaxByte = 3
         Me.txtSI89.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.txtSI89.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtSI89.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMERIC
+        Me.txtSI89.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txtSI89.NnsMsg = "入力は 1-999　です。"
         Me.txtSI89.NnsNextFocus = True
         Me.txtSI89.NnsOnlyChar = ""
@@ -615,7 +615,7 @@ Partial Class mFrmH1208MT
         Me.txtHTAX.Location = New System.Drawing.Point(480, 304)
         Me.txtHTAX.MaxLength = 1
         Me.txtHTAX.Name = "txtHTAX"
-        Me.txtHTAX.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMERIC
+        Me.txtHTAX.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角数字入力
         Me.txtHTAX.NnsDecimal = 0
         Me.txtHTAX.NnsDefault = ""
         Me.txtHTAX.NnsErrValue = False
@@ -624,7 +624,7 @@ Partial Class mFrmH1208MT
         Me.txtHTAX.NnsMaxByte = 1
         Me.txtHTAX.NnsMaxValue = New Decimal(New Integer() {1, 0, 0, 0})
         Me.txtHTAX.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtHTAX.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Strings
+        Me.txtHTAX.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.文字入力
         Me.txtHTAX.NnsMsg = "入力は 0,1　です。"
         Me.txtHTAX.NnsNextFocus = True
         Me.txtHTAX.NnsOnlyChar = "0,1"

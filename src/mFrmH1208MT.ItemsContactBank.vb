@@ -245,7 +245,7 @@ Partial Public Class mFrmH1208MT
 #Region "原価率"
 
     ''' <summary>
-    ''' Unlike the flag fields, which use USE_INTEGER, the cost rate is set to USE_NO with a decimal
+    ''' Unlike the flag fields, which use 整数入力, the cost rate is set to USE_NO with a decimal
     ''' maximum and format.
     ''' </summary>
     Private Sub sub原価率(ByVal i As Integer)
@@ -319,7 +319,7 @@ Partial Public Class mFrmH1208MT
         ' The range is applied after the name arrays are filled, on the same box. The message
         ' repeats the 0 to 1 range by hand, so keep it in step with NnsMaxValue and NnsMinValue.
         With txtSI14
-            .NnsMode = NnsTextBox.NnsTextBox.USE_MODE.USE_INTEGER
+            .NnsMode = NnsTextBox.NnsTextBox.USE_MODE.整数入力
             .NnsMaxValue = 1
             .NnsMinValue = 0
             .NnsMsg = "入力は 0, 1 です。"
@@ -584,7 +584,7 @@ Partial Public Class mFrmH1208MT
         ' The message repeats the 0 to 2 range by hand; change it together with NnsMaxValue and
         ' NnsMinValue.
         With txtSI23
-            .NnsMode = NnsTextBox.NnsTextBox.USE_MODE.USE_INTEGER
+            .NnsMode = NnsTextBox.NnsTextBox.USE_MODE.整数入力
             .NnsMaxValue = 2
             .NnsMinValue = 0
             .NnsMsg = "入力は 0, 1, 2 です。"
@@ -628,7 +628,7 @@ Partial Public Class mFrmH1208MT
         ' Same 0 to 2 range and message as 消費税区分; the two are set separately, so edit both if the
         ' range changes.
         With txtSI24
-            .NnsMode = NnsTextBox.NnsTextBox.USE_MODE.USE_INTEGER
+            .NnsMode = NnsTextBox.NnsTextBox.USE_MODE.整数入力
             .NnsMaxValue = 2
             .NnsMinValue = 0
             .NnsMsg = "入力は 0, 1, 2 です。"

@@ -15,15 +15,11 @@ Namespace NnsTextBox
         Public Enum USE_MODE
             ﾓｰﾄﾞ制限無し = 0
             共通 = 0
-            Strings = 0
             整数入力 = 1
-            USE_INTEGER = 1
             数値 = 1
-            NUMERIC = 1
             UseBetWeen = 1
             USE_NO = 1
             日付 = 2
-            [DATE] = 2
             半角のみ = 3
             ' Any text: the screen also fills these boxes with half-width kana.
             全角のみ = 4
@@ -33,7 +29,6 @@ Namespace NnsTextBox
         Public Enum CHAR_MODE
             ﾓｰﾄﾞ指定なし = 0
             半角数字入力 = 1
-            NUMERIC = 1
         End Enum
 
         Private Shared ReadOnly Shift_JIS As Encoding = Encoding.GetEncoding("Shift_JIS")
