@@ -34,7 +34,7 @@ Module ModH1208MT_Main
     Public gintIni端末 As Integer
     Public gstrIni端末名称 As String
     Public glngIni担当者 As Long
-    Public gintInt複数起動 As Integer
+    Public gintIni複数起動 As Integer
     Public gstrIniオラクル As String
     Public gstrIniCSV_READ_PATH As String
     Public gstrIniCSV_READ_PATHLast As String
@@ -65,13 +65,13 @@ Module ModH1208MT_Main
 
         Dim enc As System.Text.Encoding
         Dim rtn As String = ""
-        Dim strBYTE As Integer
+        Dim intByteCount As Integer
         enc = System.Text.Encoding.GetEncoding("Shift_JIS")
         ' In VB this also matches an empty string, so Nothing and "" both return "".
         If strDATA = Nothing Then Return rtn
-        strBYTE = enc.GetByteCount(strDATA)
+        intByteCount = enc.GetByteCount(strDATA)
         ' A string already within the limit is returned unchanged.
-        If strBYTE <= intBYTE Then
+        If intByteCount <= intBYTE Then
             rtn = strDATA
         Else    '// カット処理
             '' １バイトづつのバイト配列を作成する

@@ -1,9 +1,9 @@
 Partial Public Class mFrmH1208MT
 
     ''' <summary>
-    ''' Yields the seven extra supplier boxes in screen order, txtSI49 to txtSI55.
+    ''' Yields the delivery cycle boxes 1 to 7 in order, txtSI49 to txtSI55.
     ''' </summary>
-    Private Iterator Function SI入力欄一覧() As IEnumerable(Of NnsTextBox.NnsTextBox)
+    Private Iterator Function 納品サイクル入力欄一覧() As IEnumerable(Of NnsTextBox.NnsTextBox)
         Yield txtSI49
         Yield txtSI50
         Yield txtSI51

@@ -510,7 +510,7 @@ is_pass:
         ' This runs after the item loop, so it overrides any limit that the delivery cycle
         ' routines set. It applies to all seven boxes, whether or not those items are enabled.
         If gintDenpCutType = 3 Then
-            For Each _ctl In SI入力欄一覧()
+            For Each _ctl In 納品サイクル入力欄一覧()
                 With _ctl
                     .NnsMsg() = "入力は 0-9　です。"
                     .NnsMaxValue() = 9

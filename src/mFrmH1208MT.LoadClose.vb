@@ -114,7 +114,7 @@ Partial Public Class mFrmH1208MT
         gintIni端末 = gobjCommDB.Xml初期設定.Xml端末   ''メニュー選択rootに使用
         gstrIni端末名称 = gobjCommDB.Xml初期設定.Xml端末名称 ''起動後に更新
         glngIni担当者 = gobjCommDB.Xml初期設定.Xml担当者  ''メニュー選択時に設定
-        gintInt複数起動 = gobjCommDB.Xml初期設定.Xml複数起動
+        gintIni複数起動 = gobjCommDB.Xml初期設定.Xml複数起動
         gstrIniオラクル = gobjCommDB.Xml初期設定.Xmlオラクル
         gstrIniCSV_READ_PATH = gobjCommDB.Xml初期設定.XmlCSV_READ_PATH
         gstrIniCSV_READ_PATHLast = gobjCommDB.Xml初期設定.XmlCSV_READ_PATHLast

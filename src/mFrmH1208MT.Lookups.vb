@@ -115,26 +115,26 @@ Partial Public Class mFrmH1208MT
         End If
     End Sub
     Private Sub subTANTO_Get(ByVal blnCheck As Boolean)
-        Dim intTanto As Long
+        Dim lngTanto As Long
         Dim blnExists As Boolean
         ' Stays True unless subTANTO_OK runs. Any failed or skipped check leaves the screen marked
         ' as in error.
         mblnERR_On = True
         If mblnChk_Cancel = False Then
             ' Name slot 8 must hold a numeric code. CLng throws on anything else.
-            intTanto = CLng(CntHP.mcntHP_NAME(8))
+            lngTanto = CLng(CntHP.mcntHP_NAME(8))
 
 
             gobjTanto.mintKAISYA = gintIni会社
 
 
-            gobjTanto.mlngCD = intTanto
+            gobjTanto.mlngCD = lngTanto
             blnExists = gobjTanto.fncTANTO_Check()
 
             If blnExists Then
                 If blnCheck = False Then
                     'チェックしない場合
-                    Call subTANTO_OK(intTanto)
+                    Call subTANTO_OK(lngTanto)
                 Else
 
                     '２階層目の取得に合わせて修正箇所
@@ -143,7 +143,7 @@ Partial Public Class mFrmH1208MT
                         'END 2016/08/12
                         'チェックする場合
                         'パスワードの設定がない場合はパス不要
-                        Call subTANTO_OK(intTanto)
+                        Call subTANTO_OK(lngTanto)
                     Else
                         ' The entered value is compared as a number with the staff's stored
                         ' password.
@@ -151,7 +151,7 @@ Partial Public Class mFrmH1208MT
                         'START 2016/08/12　(第３正規化可変に伴う対応)
                         If gobjTanto.mintPassWord = gobjPassWord.mintPassWord Then
                             'END 2016/02/19
-                            Call subTANTO_OK(intTanto)
+                            Call subTANTO_OK(lngTanto)
                         Else
                             MsgBox("パスワードが違います。担当者入力できません")
                             mblnERR_On = True
@@ -241,18 +241,18 @@ Partial Public Class mFrmH1208MT
             sub仕入先内容表示()
 
             If gintLastSiireDisp = 1 Then
-                Dim intRetsu As Integer
+                Dim intLastSiireDate As Integer
                 With gobjSiire
                     .mintKAISYA = gintIni会社
-                    intRetsu = .FncLast_Siire_Date(intSIIRE)
+                    intLastSiireDate = .FncLast_Siire_Date(intSIIRE)
                 End With
 
                 ' The last purchase date is an 8-digit number, and 0 means none. For example,
                 ' 12345678 shows as "1234/56/78".
-                If intRetsu = 0 Then
+                If intLastSiireDate = 0 Then
                     lblLastSiireDate.Text = ""
                 Else
-                    lblLastSiireDate.Text = Format(intRetsu, "0000/00/00")
+                    lblLastSiireDate.Text = Format(intLastSiireDate, "0000/00/00")
                 End If
             End If
 
@@ -407,7 +407,7 @@ Partial Public Class mFrmH1208MT
 
     End Sub
 
-    Private Sub Tbox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSI6.LostFocus
+    Private Sub txt郵便番号_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSI6.LostFocus
         Dim intZip As Integer
         If mblnChk_Cancel = True Then
             '処理なし
