@@ -5,7 +5,7 @@ Partial Class mFrmH1208MT
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeComponentBankOrderBoxes()
         '
         'txtSI24
         '

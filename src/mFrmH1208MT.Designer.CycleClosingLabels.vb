@@ -4,7 +4,7 @@ Partial Class mFrmH1208MT
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeComponentCycleClosingLabels()
         '
         'txtSI53
         '

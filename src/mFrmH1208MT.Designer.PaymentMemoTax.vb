@@ -5,7 +5,7 @@ Partial Class mFrmH1208MT
     'Windows フォーム デザイナを使用して変更できます。  
     'コード エディタを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeComponentPaymentMemoTax()
         '
         'txtSI61
         '

@@ -910,8 +910,8 @@ Partial Class mFrmH1208MT
         Me.txtSI23.Text = "9"
         Me.txtSI23.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.txtSI23.Visible = False
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeComponentBankOrderBoxes()
+        InitializeComponentCycleClosingLabels()
+        InitializeComponentPaymentMemoTax()
     End Sub
 End Class
