@@ -303,7 +303,7 @@ Partial Public Class mFrmH1208MT
         gudtItmNM(i) = mudt項目Data(i).mstrName
         mudtItemNM(i) = mudt項目Data(i).mstrMemo2
     End Sub
-    Private Sub Sub為替端数66(ByVal i As Integer)
+    Private Sub sub為替端数66(ByVal i As Integer)
         With mudt項目Data(i)
             Me.lblSI66.Visible = True
             Me.lblSI66.Text = .mstrName
@@ -335,7 +335,7 @@ Partial Public Class mFrmH1208MT
             End With
         End With
     End Sub
-    Private Sub Sub為替少数67(ByVal i As Integer)
+    Private Sub sub為替少数67(ByVal i As Integer)
         With mudt項目Data(i)
             Me.lblSI67.Visible = True
             Me.lblSI67.Text = .mstrName
@@ -362,7 +362,7 @@ Partial Public Class mFrmH1208MT
             End With
         End With
     End Sub
-    Private Sub Sub印字順83(ByVal i As Integer)
+    Private Sub sub印字順83(ByVal i As Integer)
         With mudt項目Data(i)
             Me.lblSI83.Visible = True
             Me.lblSI83.Text = .mstrName
@@ -389,7 +389,7 @@ Partial Public Class mFrmH1208MT
             End With
         End With
     End Sub
-    Private Sub Sub原価端数処理84(ByVal i As Integer)
+    Private Sub sub原価端数処理84(ByVal i As Integer)
         With mudt項目Data(i)
             Me.lbl2SI84.Visible = True
             Me.lbl2SI84.Top = .mintLine
@@ -420,7 +420,7 @@ Partial Public Class mFrmH1208MT
             End With
         End With
     End Sub
-    Private Sub Sub売価端数処理85(ByVal i As Integer)
+    Private Sub sub売価端数処理85(ByVal i As Integer)
         With mudt項目Data(i)
             Me.lblSI85.Visible = True
             Me.lblSI85.Text = .mstrName
@@ -445,7 +445,7 @@ Partial Public Class mFrmH1208MT
             End With
         End With
     End Sub
-    Private Sub Subメモ1(ByVal i As Integer)
+    Private Sub subメモ1(ByVal i As Integer)
         With mudt項目Data(i)
             Me.lblMemo1.Visible = True
             Me.lblMemo1.Text = .mstrName
@@ -471,7 +471,7 @@ Partial Public Class mFrmH1208MT
             End With
         End With
     End Sub
-    Private Sub Subメモ2(ByVal i As Integer)
+    Private Sub subメモ2(ByVal i As Integer)
         With mudt項目Data(i)
             Me.lblMemo2.Visible = True
             Me.lblMemo2.Text = .mstrName
@@ -495,7 +495,7 @@ Partial Public Class mFrmH1208MT
             End With
         End With
     End Sub
-    Private Sub Sub掛率89(ByVal i As Integer)
+    Private Sub sub掛率89(ByVal i As Integer)
         With mudt項目Data(i)
             Me.lblSI89.Visible = True
             Me.lblSI89.Text = .mstrName
