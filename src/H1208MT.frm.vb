@@ -350,7 +350,7 @@ Partial Public Class mFrmH1208MT
         ' conversions below get a number. For example, a blank closing day becomes "0".
         If Trim(NnsTxt.Text) = "" Then
             Select Case intNo
-                Case 3, 4, 5, 7, 8, 9, 10, 11, 25, 27, 31, 32
+                Case 3, 4, 5, 6, 7, 8, 9, 10, 11, 25, 27, 31, 32
                     NnsTxt.Text = " "
                 Case Else
                     NnsTxt.Text = "0"

@@ -86,6 +86,15 @@ Public Class StaffPostalTests
             s.Enter("txtSI6", "1234")
             Assert.Equal("郵便番号は６桁以上です。", s.Messages.Last())
             Assert.Equal("txtSI6", s.Active())
+            ' A blank postal code is passed with no message, and F3 on the postal box gives free mode.
+            s.Enter("txtSI6", "")
+            Assert.Equal(1, s.Messages.Count)
+            Assert.Equal("txtSI12", s.Active())
+            s.Type("txtSI6", "")
+            s.Key(Keys.F3)
+            Assert.Equal(1, s.Messages.Count)
+            Assert.Equal("", s.Text("lbl処理区分"))
+            Assert.Equal("txtCD", s.Active())
         End Using
     End Sub
 
